@@ -1,0 +1,195 @@
+Imports Microsoft.VisualBasic
+Imports System.Drawing
+Imports System.Drawing.Drawing2D
+Imports System.Drawing.Drawing2D.GraphicsPath
+Imports System.Drawing.Imaging
+Imports System.Drawing.Text
+Imports System
+Imports System.Collections
+Public Class LineChartAbs
+    Public Structure datapoint
+        Dim x As Single   'X-value
+        Dim y As Double   'Y-value
+        Dim valid As Boolean  'joint with previous point?
+    End Structure
+    Public b As Bitmap              'actual bitmap
+    Public Title As String = "Default Title"
+    Public chartValues As New ArrayList     'stores datapoints
+    Public Xorigin As Single = 0
+    Public Yorigin As Single = 0
+    Public ScaleX As Single      'what X-value corresponds to the right hand side of the chart
+    Public ScaleY As Single      'what Y-value corresponds to top of chart
+    Private Xdivs As Single         'number of X-axis divisions
+    Private Ydivs As Single         'number of Y-axis divisions
+    Private Width As Integer        'width of bitmap
+    Private Height As Integer       'height of bitmap
+    Private g As Graphics
+    Private iMaxXVal As Single = 0
+
+    Public Sub New(ByVal myWidth As Integer, ByVal myHeight As Integer)
+        Width = myWidth
+        Height = myHeight
+        'set scaling to default (1 reading per unit)
+        ScaleX = myWidth
+        ScaleY = myHeight
+        b = New Bitmap(myWidth, myHeight)
+        g = Graphics.FromImage(b)
+        iMaxXVal = 0
+    End Sub
+
+    Public Sub AddValue(x As Integer, y As Double, xCaption As String, yCaption As String)
+        Dim adp As datapoint
+        adp.x = x
+        adp.y = y
+        ' Only the largest time sets the minute axis. Negative times leave it at 0.
+        If (x > iMaxXVal) Then
+            iMaxXVal = x
+        End If
+        adp.valid = True
+        chartValues.Add(adp)
+    End Sub
+
+    Public Sub AddValue(x As Integer, y As Double)
+        AddValue(x, y, x.ToString(), y.ToString())
+    End Sub
+
+    Public Sub Draw(filename As String)
+        Dim LinePen As New Pen(Color.Black, 1)
+        Dim AxisPen As New Pen(Color.FromArgb(186, 5, 5), 1)
+        Dim AxisPen2 As New Pen(Color.Blue, 1)
+        Dim GridPen As New Pen(System.Drawing.Brushes.Black)
+        Dim AxisTxt As New SolidBrush(Color.Blue)
+        Dim YAxisTxt As New SolidBrush(Color.FromArgb(109, 44, 0))
+        Dim XAxisTxt As New SolidBrush(Color.FromArgb(109, 44, 0))
+        Dim MarkTxt As New SolidBrush(Color.Black)
+        Dim MarkFont As New Font("verdana", 8, FontStyle.Bold)
+        g.FillRectangle(New SolidBrush(Color.LightYellow), 0, 0, Width, Height)
+        Dim border As Integer = 50
+        ' There is a 50 px margin on each side, so 600x400 leaves a 500x300 plot.
+        Dim areaWidth As Integer = Width - (2 * border)
+        Dim areaHeight As Integer = Height - (2 * border)
+        GridPen.DashStyle = System.Drawing.Drawing2D.DashStyle.Dash
+        g.DrawRectangle(New Pen(Color.Blue, 1), border, border, areaWidth, areaHeight)
+
+        g.DrawString(Title, New Font("verdana", 10, FontStyle.Bold), AxisTxt, Width / 6, 5)
+
+        Dim span As TimeSpan = TimeSpan.FromSeconds(iMaxXVal)
+        ' There is one division per minute of the largest time, plus one. For 600 s that gives 11
+        ' divisions. CInt rounds halves to even.
+        Xdivs = CInt(span.TotalMinutes + 1)
+        Dim valXdivs, skipXdivs As Integer
+        valXdivs = 0
+        skipXdivs = 5
+        'steps on X axis
+        While valXdivs <= Xdivs
+            Dim bDrawn As Boolean = False
+            Dim intX As Single = border + (valXdivs * areaWidth) / Xdivs
+            Dim yBase As Single = Height - border
+            Dim dProc As Single = Xorigin + (ScaleX * valXdivs / Xdivs)
+            Dim dpbText As String = dProc.ToString()
+            If valXdivs = Xdivs Then
+                dpbText = "Čas(min)->" & vbCrLf & " "
+                g.DrawString(dpbText, MarkFont, AxisTxt, intX - 30, yBase + 23)
+
+
+            ElseIf valXdivs Mod skipXdivs = 0 Then
+
+                dpbText = valXdivs.ToString()
+                'real value
+
+                g.DrawString(dpbText, MarkFont, MarkTxt, intX - 10, yBase + 10)
+                'draw the tick mark
+                g.DrawLine(Pens.Blue, intX, yBase + 4, intX, yBase - 4)
+                bDrawn = True
+
+            End If
+            'draw the small tick mark
+            If Not bDrawn Then g.DrawLine(LinePen, intX, yBase + 2, intX, yBase - 2)
+            ' Only the increment of valXdivs matters; the Math.Min result is discarded.
+            Math.Min(System.Threading.Interlocked.Increment(valXdivs), valXdivs - 1)
+        End While
+        'steps on Y axis
+        valXdivs = 0
+        Ydivs = ScaleY
+        ' A fractional ScaleY between two ranges, such as 23.5, matches no case and keeps the skip
+        ' of 5 left from the X axis.
+        Select Case Ydivs
+            Case Is < 15
+                skipXdivs = 1
+            Case 15 To 23
+                skipXdivs = 2
+            Case 24 To 32
+                skipXdivs = 3
+            Case 33 To 40
+                skipXdivs = 4
+            Case Is > 40
+                skipXdivs = 5
+        End Select
+        While valXdivs <= Ydivs
+            Dim intY As Single = border
+            ' This reduces to border + valXdivs * areaHeight / Ydivs, so 0 sits at the top and
+            ' depth grows downward. With areaHeight 300, border 50, ScaleY 30 and step 10, the
+            ' line falls at y=150.
+            Dim yBase As Single = areaHeight - (areaHeight + border - valXdivs * areaHeight / Ydivs) + 2 * border
+            Dim dpbText As String = (Yorigin + (ScaleY * valXdivs / Ydivs)).ToString()
+
+            If valXdivs = Ydivs Then
+                Dim drawFormat As New StringFormat()
+
+                drawFormat.FormatFlags = System.Drawing.StringFormatFlags.DirectionVertical
+
+                dpbText = "Hloubka(m)->"
+                g.DrawString(dpbText, MarkFont, AxisTxt, 5, yBase - 45 - areaHeight + border, drawFormat)
+
+
+            ElseIf valXdivs Mod skipXdivs = 0 Then
+                g.DrawString(dpbText, MarkFont, MarkTxt, 20, yBase - 6)
+
+                'draw the tick mark
+                g.DrawLine(LinePen, intY + 4, yBase, intY - 4, yBase)
+            Else
+                dpbText = ""
+                g.DrawString(dpbText, MarkFont, MarkTxt, 20, yBase - 6)
+
+                'draw the tick mark
+                g.DrawLine(LinePen, intY + 2, yBase, intY - 2, yBase)
+            End If
+            'draw the grid line
+            If (valXdivs <> 0) And (valXdivs <> Ydivs) Then g.DrawLine(GridPen, border, yBase, border + areaWidth, yBase)
+            ' Only the increment of valXdivs matters; the Math.Min result is discarded.
+            Math.Min(System.Threading.Interlocked.Increment(valXdivs), valXdivs - 1)
+        End While
+        ' Moves the origin to the plot corner, so depth 0 is drawn at the top, like the Y labels.
+        g.TranslateTransform(border, border)
+
+        ' Scale the graphics.
+        g.ScaleTransform(1, 1)
+        Dim pdp As New datapoint
+        ' The first point has no predecessor, so lines start at the second point.
+        pdp.valid = False
+        Dim count As Integer = 0
+        'draw data points
+        For Each o As datapoint In chartValues
+            Dim dp As datapoint = o
+            'joined points
+            If pdp.valid Then
+                ' Points are placed by ScaleX, not by the minute divisions. They match the ticks
+                ' only when ScaleX equals 60 * Xdivs seconds.
+                Dim prevx As Single = areaWidth * (pdp.x - Xorigin) / ScaleX
+                Dim prevy As Single = areaHeight * (pdp.y - Yorigin) / ScaleY
+                Dim currx As Single = areaWidth * (dp.x - Xorigin) / ScaleX
+                Dim curry As Single = areaHeight * (dp.y - Yorigin) / ScaleY
+                g.DrawLine(AxisPen2, prevx, prevy, currx, curry)
+            End If
+
+            pdp = dp
+            count = count + 1
+        Next
+        'write the copyright message
+        g.DrawString("© SolsaVex", New System.Drawing.Font("verdana", 7, FontStyle.Bold), MarkTxt, -30, areaHeight + 28)
+        b.Save(filename, ImageFormat.Gif)
+        ' The bitmap is released here, so this instance can be drawn only once.
+        b.Dispose()
+
+    End Sub
+End Class
