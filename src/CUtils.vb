@@ -72,6 +72,11 @@ Public Class CUtils
 
     Public Const TYPE_DIVE_GEAR As Int32 = 35
 
+    Public Enum ItemTypeEnum
+        ITEM_TYPE_OBJECT_DIVESTART = TYPE_DIVE_START
+        ITEM_TYPE_OBJECT_GEAR = TYPE_DIVE_GEAR
+    End Enum
+
     ' sloupce tabulek
     ' Items
     Public Const COL_ITEM_ID As String = "ItemID"
