@@ -23,7 +23,8 @@ Friend Class Modals
                 Try
                     For Each oForm As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
                         Seen.Add(Describe(oForm))
-                        If m_oAnswers.Count > 0 Then m_oAnswers.Dequeue()(oForm)
+                        Dim oAnswer As Action(Of Form) = If(m_oAnswers.Count > 0, m_oAnswers.Dequeue(), Nothing)
+                        If oAnswer IsNot Nothing Then oAnswer(oForm)
                         If Not oForm.IsDisposed AndAlso oForm.Visible Then oForm.Close()
                     Next
                 Finally

@@ -1,0 +1,66 @@
+Imports Microsoft.Win32
+
+''' <summary>
+''' What a test starts from: a copy of the sample logbook database, the program's stored settings
+''' and the recorded logbook installation, and the main window opened as a user opens it.
+''' </summary>
+Friend Module Sample
+    Public Const PASSWORD As String = "BRAVANIA_DB_PASSWORD"
+    Private Const UNINSTALL As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall"
+
+    ''' <summary>Makes a new folder holding D9.mdb from stubs/D9.sql; returns the folder, ending in "/".</summary>
+    Public Function MakeDatabase() As String
+        Dim sFolder As String = Path.Combine(Path.GetTempPath(), "solsavex-" & Guid.NewGuid().ToString("N")) & "/"
+        Directory.CreateDirectory(sFolder)
+        Dim sScript As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "D9.sql")
+        Using oProcess As Process = Process.Start(New ProcessStartInfo("sqlite3", """" & sFolder & "D9.mdb"" "".read " & sScript & """") With {.UseShellExecute = False})
+            oProcess.WaitForExit()
+            Assert.Equal(0, oProcess.ExitCode)
+        End Using
+        Return sFolder
+    End Function
+
+    ''' <summary>No stored settings and no recorded installation.</summary>
+    Public Sub ClearRegistry()
+        Registry.CurrentUser.DeleteSubKey("Software\SolsaVex", False)
+        Registry.LocalMachine.DeleteSubKey(UNINSTALL & "\SuuntoSample", False)
+        If Directory.Exists(ListingFolder) Then Directory.Delete(ListingFolder)
+    End Sub
+
+    ''' <summary>Records an installed logbook program in the folder, the way the start command does.</summary>
+    Public Sub RecordInstall(ByVal vsFolder As String)
+        Using oKey As RegistryKey = Registry.LocalMachine.CreateSubKey(UNINSTALL & "\SuuntoSample")
+            oKey.SetValue("InstallLocation", vsFolder)
+        End Using
+        Directory.CreateDirectory(ListingFolder)
+    End Sub
+
+    ''' <summary>
+    ''' Mono keeps a key as a folder named in lower case and lists subkeys by their folders' names,
+    ''' so a folder in the name's own case lists the key as "Suunto...".
+    ''' </summary>
+    Private ReadOnly Property ListingFolder As String
+        Get
+            Return Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH") & "/LocalMachine/" & UNINSTALL.ToLower().Replace("\", "/") & "/SuuntoSample"
+        End Get
+    End Property
+
+    Public Sub StoreSetting(ByVal vsName As String, ByVal voValue As Object)
+        Registry.SetValue("HKEY_CURRENT_USER\Software\SolsaVex", vsName, voValue)
+    End Sub
+
+    ''' <summary>Opens the main window (not modally, so that a test can work in it).</summary>
+    Public Function Open() As FMain
+        Dim oMain As New FMain
+        oMain.Show()
+        Return oMain
+    End Function
+
+    Public Function Items(ByVal voCombo As ComboBox) As String()
+        Return voCombo.Items.Cast(Of Object)().Select(Function(o) voCombo.GetItemText(o)).ToArray()
+    End Function
+
+    Public Function Items(ByVal voList As ListBox) As String()
+        Return voList.Items.Cast(Of Object)().Select(Function(o) voList.GetItemText(o)).ToArray()
+    End Function
+End Module
