@@ -187,7 +187,9 @@ Public Class LineChartAbs
         Next
         'write the copyright message
         g.DrawString("© SolsaVex", New System.Drawing.Font("verdana", 7, FontStyle.Bold), MarkTxt, -30, areaHeight + 28)
-        b.Save(filename, ImageFormat.Gif)
+        Using oStream As IO.Stream = IO.File.Create(filename)
+            b.Save(oStream, ImageFormat.Gif)
+        End Using
         ' The bitmap is released here, so this instance can be drawn only once.
         b.Dispose()
 

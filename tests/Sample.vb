@@ -20,6 +20,16 @@ Friend Module Sample
         Return sFolder
     End Function
 
+    ''' <summary>Copies the templates shipped beside the program into the folder; returns the copy's folder.</summary>
+    Public Function CopyTemplates(ByVal vsFolder As String) As String
+        Dim sTemplates As String = vsFolder & "Templates/"
+        Directory.CreateDirectory(sTemplates & "Export")
+        For Each sFile As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Templates"))
+            File.Copy(sFile, sTemplates & Path.GetFileName(sFile))
+        Next
+        Return sTemplates
+    End Function
+
     ''' <summary>No stored settings and no recorded installation.</summary>
     Public Sub ClearRegistry()
         Registry.CurrentUser.DeleteSubKey("Software\SolsaVex", False)
