@@ -1,7 +1,7 @@
 ''' <summary>HTML export of one dive and of several, with the depth-profile chart (FMain, CUtils, LineChartAbs).</summary>
 Public Class ExportTests
     Private ReadOnly m_sFolder As String = MakeDatabase()
-    Private ReadOnly m_sTemplates As String = CopyTemplates(m_sFolder)
+    Private ReadOnly m_sTemplates As String = CopyShipped(m_sFolder, "Templates")
     Private ReadOnly m_oMain As FMain
     ' The folder button adds "\" to the folder it picks.
     Private ReadOnly m_sChosen As String = m_sTemplates.TrimEnd("/"c) & "\"

@@ -20,14 +20,16 @@ Friend Module Sample
         Return sFolder
     End Function
 
-    ''' <summary>Copies the templates shipped beside the program into the folder; returns the copy's folder.</summary>
-    Public Function CopyTemplates(ByVal vsFolder As String) As String
-        Dim sTemplates As String = vsFolder & "Templates/"
-        Directory.CreateDirectory(sTemplates & "Export")
-        For Each sFile As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Templates"))
-            File.Copy(sFile, sTemplates & Path.GetFileName(sFile))
+    ''' <summary>Copies a folder shipped beside the program (Templates, Reports) into the folder; returns the copy, ending in "/".</summary>
+    Public Function CopyShipped(ByVal vsFolder As String, ByVal vsName As String) As String
+        Dim sCopy As String = vsFolder & vsName & "/"
+        Directory.CreateDirectory(sCopy)
+        For Each sFile As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, vsName))
+            File.Copy(sFile, sCopy & Path.GetFileName(sFile))
         Next
-        Return sTemplates
+        ' The build makes the Export folder beside the shipped templates.
+        If vsName = "Templates" Then Directory.CreateDirectory(sCopy & "Export")
+        Return sCopy
     End Function
 
     ''' <summary>No stored settings and no recorded installation.</summary>
