@@ -2,7 +2,8 @@
 -- makes data/D9.mdb from it with: sqlite3 data/D9.mdb < stubs/D9.sql
 -- Items and TrackPoints carry the columns and types of BRAVANIADataSet's tables of those names.
 -- Items.Type: 0 diver, 33 dive start, 35 gear; a dive's and a gear item's UserID is its diver's
--- ItemID, a track point's LogID its dive's ItemID. DatabasePassword holds the file's password.
+-- ItemID, a track point's LogID its dive's ItemID. Yes/No (BIT) columns are never null, as in Jet.
+-- DatabasePassword holds the file's password.
 
 CREATE TABLE DatabasePassword (Password VARCHAR(255));
 INSERT INTO DatabasePassword VALUES ('BRAVANIA_DB_PASSWORD');
@@ -11,7 +12,7 @@ CREATE TABLE Items (
     ItemID INTEGER PRIMARY KEY AUTOINCREMENT, Type INT, IconID SMALLINT, Parent INT, UserID INT,
     Name VARCHAR(255), StartTime DATETIME, EndTime DATETIME, Latitude DOUBLE, Longitude DOUBLE,
     AvgSpeed DOUBLE, Distance DOUBLE, MaxSpeed DOUBLE, Altitude DOUBLE, Notes TEXT,
-    AllowDelete BIT, AllowMove BIT,
+    AllowDelete BIT NOT NULL DEFAULT 0, AllowMove BIT NOT NULL DEFAULT 0,
     i_custom1 INT, i_custom2 INT, i_custom3 INT, i_custom4 INT, i_custom5 INT, i_custom6 INT,
     i_custom7 INT, i_custom8 INT, i_custom9 INT, i_custom10 INT, i_custom11 INT, i_custom12 INT,
     i_custom13 INT, i_custom14 INT, i_custom15 INT, i_custom16 INT, i_custom17 INT, i_custom18 INT,
@@ -22,7 +23,8 @@ CREATE TABLE Items (
     d_custom1 DOUBLE, d_custom2 DOUBLE, d_custom3 DOUBLE, d_custom4 DOUBLE, d_custom5 DOUBLE,
     d_custom6 DOUBLE, d_custom7 DOUBLE, d_custom8 DOUBLE, d_custom9 DOUBLE, d_custom10 DOUBLE,
     d_custom11 DOUBLE, d_custom12 DOUBLE, d_custom13 DOUBLE, d_custom14 DOUBLE,
-    b_custom1 BIT, b_custom2 BIT, b_custom3 BIT, b_custom4 BIT, b_custom5 BIT,
+    b_custom1 BIT NOT NULL DEFAULT 0, b_custom2 BIT NOT NULL DEFAULT 0, b_custom3 BIT NOT NULL DEFAULT 0,
+    b_custom4 BIT NOT NULL DEFAULT 0, b_custom5 BIT NOT NULL DEFAULT 0,
     memo TEXT, d_custom15 DOUBLE, d_custom16 DOUBLE, d_custom17 DOUBLE, t_custom12 VARCHAR(255),
     i_custom23 INT, i_custom24 INT, i_custom25 INT, i_custom26 INT,
     d_custom18 DOUBLE, d_custom19 DOUBLE, d_custom20 DOUBLE, d_custom21 DOUBLE, d_custom22 DOUBLE,

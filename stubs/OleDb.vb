@@ -62,6 +62,12 @@ Namespace Global.System.Data.OleDb
         Private ReadOnly m_sSelect As String
         Private ReadOnly m_oConnection As OleDbConnection
 
+        Public Property InsertCommand As OleDbCommand
+        Public Property UpdateCommand As OleDbCommand
+
+        Public Sub New()
+        End Sub
+
         Public Sub New(ByVal vsSelectCommandText As String, ByVal voConnection As OleDbConnection)
             m_sSelect = vsSelectCommandText
             m_oConnection = voConnection
@@ -76,6 +82,36 @@ Namespace Global.System.Data.OleDb
                 Throw New OleDbException(ex.Message, ex)
             End Try
         End Function
+    End Class
+
+    ''' <summary>A command whose parameters stand, in order, for the "?" marks of its text.</summary>
+    Public Class OleDbCommand
+        Public Property Connection As OleDbConnection
+        Public Property CommandText As String
+        Public ReadOnly Property Parameters As New List(Of OleDbParameter)
+
+        Public Function ExecuteNonQuery() As Integer
+            Try
+                Using oCommand As New SqliteCommand(CommandText, Connection.Sqlite)
+                    For Each oParameter As OleDbParameter In Parameters
+                        oCommand.Parameters.Add(New SqliteParameter With {.Value = oParameter.Value})
+                    Next
+                    Return oCommand.ExecuteNonQuery()
+                End Using
+            Catch ex As SqliteException
+                Throw New OleDbException(ex.Message, ex)
+            End Try
+        End Function
+    End Class
+
+    Public Class OleDbParameter
+        Public Property Value As Object
+
+        Public Sub New(ByVal vsName As String, ByVal veType As OleDbType, ByVal viSize As Integer, ByVal veDirection As ParameterDirection,
+                       ByVal vbPrecision As Byte, ByVal vbScale As Byte, ByVal vsSourceColumn As String, ByVal veSourceVersion As DataRowVersion,
+                       ByVal vbSourceColumnNullMapping As Boolean, ByVal voValue As Object)
+            Value = voValue
+        End Sub
     End Class
 
 End Namespace
