@@ -482,7 +482,7 @@ Public Class CUtils
             End If
 
             ' komponování parametrů 
-            Dim s_params As String = "nazev=" + HttpUtility.HtmlEncode(CStr(rdrDiveData(COL_LOKALITA)))
+            Dim s_params As String = "nazev=" + HttpUtility.UrlEncode(CStr(rdrDiveData(COL_LOKALITA)))
             s_params = s_params + "&dat=" + Format(rdrDiveData(COL_STARTTIME), "dd.MM.yyyy").ToString()
             s_params = s_params + "&cas=" + CDate(rdrDiveData(COL_STARTTIME)).TimeOfDay.ToString()
             ' The depth is converted with the current culture, so the decimal separator follows
@@ -491,7 +491,7 @@ Public Class CUtils
 
             s_params = s_params + "&tpx=" + rdrDiveData(COL_TEMP_START_DIVE).ToString()
             s_params = s_params + "&tpn=" + rdrDiveData(COL_TEMP_MAX_DEPTH).ToString()
-            s_params = s_params + "&pzn=" + HttpUtility.HtmlEncode( _
+            s_params = s_params + "&pzn=" + HttpUtility.UrlEncode( _
                                         CStr(IIf(rdrDiveData(COL_COMMENTS) Is DBNull.Value, "", rdrDiveData(COL_COMMENTS))))
 
             href = DEFAULT_REP2SP_URL + DEFAULT_REP2SP_FILENAME + s_params
@@ -499,9 +499,10 @@ Public Class CUtils
             request = WebRequest.Create(href)
             ' pro export je nutný identifikátor - AspSessionId
             request.Headers.Add(HttpRequestHeader.Cookie, response.Headers("Set-Cookie"))
-            response = Nothing
+            response.Close()
             response = request.GetResponse()
             rc = response.StatusCode
+            response.Close()
             If rc <> HttpStatusCode.OK Then
                 rsErrDesc = response.StatusDescription
                 Return L_RET_ERR
