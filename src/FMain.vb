@@ -481,13 +481,10 @@ Public Class FMain
         'nacteni profilu daneho ponoru a oddycemu
         rbReadDivProfile = GetDiveProfile(txtDBPath.Text, sSDMDBPwd, voDive("ItemID"), voDive("i_custom4"), rdtProfileData, rsErrDesc)
 
-        'pokud je cislo ponoru zadano, pricte se k cislu ponoru
-        If Not txtDiveNumAdd.Value = 0 Then
-            Dim actDive As DataRow = m_dtDiveStarts.Rows(lstDives.SelectedIndex)
-            actDive("i_custom11") += txtDiveNumAdd.Value
-        End If
+        'k cislu ponoru, jak je nacteno z databaze, se pricte zadany pocet ponoru
+        voDive("i_custom11") = voDive("i_custom11", DataRowVersion.Original) + txtDiveNumAdd.Value
 
-        rtTotalDiveTime = CalcTotalDiveTime(m_dtDiveStarts, txtTotalDiveTimeAdd.Value, lstDives.SelectedIndex + 1)
+        rtTotalDiveTime = CalcTotalDiveTime(m_dtDiveStarts, txtTotalDiveTimeAdd.Value, m_dtDiveStarts.Rows.IndexOf(voDive) + 1)
 
         'nacteni vybavy potapece
         rbReadDivProfile = GetItemsByType(txtDBPath.Text, sSDMDBPwd, ItemTypeEnum.ITEM_TYPE_OBJECT_GEAR, voDive("UserID"), rdtDiveGear, rsErrDesc)

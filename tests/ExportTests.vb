@@ -89,6 +89,29 @@ Public Class ExportTests
     End Sub
 
     <Fact>
+    Public Sub EachPageShowsItsDivesNumberRaisedOnceAndTheTotalTimeUpToThatDiveHoweverOftenExported()
+        ChooseTemplates()
+        m_oMain.cboHTMLTemplate.SelectedItem = "ponor.htm"
+        m_oMain.txtDiveNumAdd.Value = 100
+        m_oMain.txtTotalDiveTimeAdd.Value = 60
+        m_oMain.chkMultipleReport.Checked = True
+        For i As Integer = 0 To 2
+            m_oMain.lstDives.SetSelected(i, True)
+        Next
+
+        For iExport As Integer = 1 To 2
+            Export()
+            For Each oPage In {New With {.File = "ponor_Lom Borek_18052024_930.htm", .Number = 112, .Total = "00:43:00"},
+                               New With {.File = "ponor_Jezero Milada_22062024_145.htm", .Number = 113, .Total = "01:28:00"},
+                               New With {.File = "ponor_Lom Jesenny_10082024_1115.htm", .Number = 114, .Total = "02:06:00"}}
+                Dim sPage As String = File.ReadAllText(m_sTemplates & "Export/" & oPage.File)
+                Assert.Contains("<td>Číslo ponoru</td><td>" & oPage.Number & "</td>", sPage)
+                Assert.Contains("<td>Celkový čas ponorů</td><td>" & oPage.Total & "</td>", sPage)
+            Next
+        Next
+    End Sub
+
+    <Fact>
     Public Sub WithNoTemplateChosenOrOneThatCantBeReadTheProgramSaysSoAndWritesNothing()
         Assert.Equal({"Chyba!: Není vybrána žádná HTML předloha!"}, Export())
 
