@@ -1,5 +1,7 @@
 ''' <summary>HTML export of one dive and of several, with the depth-profile chart (FMain, CUtils, LineChartAbs).</summary>
 Public Class ExportTests
+    Implements IDisposable
+
     Private ReadOnly m_sFolder As String = MakeDatabase()
     Private ReadOnly m_sTemplates As String = CopyShipped(m_sFolder, "Templates")
     Private ReadOnly m_oMain As FMain
@@ -8,9 +10,7 @@ Public Class ExportTests
 
     Public Sub New()
         ClearRegistry()
-        RecordInstall(m_sFolder)
-        m_oMain = Open()
-        m_oMain.btnLoad.PerformClick()
+        m_oMain = OpenWithDives(m_sFolder)
     End Sub
 
     Private Function Export() As List(Of String)
@@ -134,5 +134,9 @@ Public Class ExportTests
         Assert.Equal(SelectionMode.MultiSimple, m_oMain.lstDives.SelectionMode)
         m_oMain.chkMultipleReport.Checked = False
         Assert.Equal(SelectionMode.One, m_oMain.lstDives.SelectionMode)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        m_oMain.Close()
     End Sub
 End Class

@@ -11,9 +11,7 @@ Public Class PortalTests
 
     Public Sub New()
         ClearRegistry()
-        RecordInstall(m_sFolder)
-        m_oMain = Open()
-        m_oMain.btnLoad.PerformClick()
+        m_oMain = OpenWithDives(m_sFolder)
     End Sub
 
     ''' <summary>Starts the stand-in on the port that http_proxy names, and waits until it listens.</summary>

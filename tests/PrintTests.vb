@@ -1,15 +1,15 @@
 ''' <summary>Printing a dive report: the report window with the shipped RDLC report (FMain, CUtils, FRepGen).</summary>
 Public Class PrintTests
+    Implements IDisposable
+
     Private ReadOnly m_sFolder As String = MakeDatabase()
     Private ReadOnly m_sReports As String = CopyShipped(m_sFolder, "Reports")
     Private ReadOnly m_oMain As FMain
 
     Public Sub New()
         ClearRegistry()
-        RecordInstall(m_sFolder)
         StoreSetting("HTML_Templates_Path", CopyShipped(m_sFolder, "Templates"))
-        m_oMain = Open()
-        m_oMain.btnLoad.PerformClick()
+        m_oMain = OpenWithDives(m_sFolder)
     End Sub
 
     ''' <summary>Runs the action and returns what each report window that opened showed.</summary>
@@ -64,5 +64,9 @@ Public Class PrintTests
         Dim oModals As New Modals()
         oModals.Run(Sub() m_oMain.btnPrint.PerformClick())
         Assert.Equal({"Chyba!: Není vybrána žádná sestava!"}, oModals.Seen)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        m_oMain.Close()
     End Sub
 End Class

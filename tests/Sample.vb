@@ -68,6 +68,14 @@ Friend Module Sample
         Return oMain
     End Function
 
+    ''' <summary>Records the installed database in the folder, opens the main window and loads the first diver's dives.</summary>
+    Public Function OpenWithDives(ByVal vsFolder As String) As FMain
+        RecordInstall(vsFolder)
+        Dim oMain As FMain = Open()
+        oMain.btnLoad.PerformClick()
+        Return oMain
+    End Function
+
     Public Function Items(ByVal voCombo As ComboBox) As String()
         Return voCombo.Items.Cast(Of Object)().Select(Function(o) voCombo.GetItemText(o)).ToArray()
     End Function

@@ -3,7 +3,7 @@
 Public Class StartTests
     <Fact>
     Public Sub MainOpensTheWindowWithItsTwoTabsAndReturnsWhenItCloses()
-        Microsoft.Win32.Registry.CurrentUser.DeleteSubKey("Software\SolsaVex", False)
+        ClearRegistry()
         Dim asTabs As New List(Of String)
         Dim bImages As Boolean
         Dim oModals As New Modals(Sub(voForm)
