@@ -79,6 +79,7 @@ Public Class ExportTests
         Assert.Equal(asPages.Concat(asPages.Select(Function(s) s & ".gif")).Concat({"index.htm", "main.htm", "menu.htm"}).OrderBy(Function(s) s),
                      Directory.GetFiles(m_sTemplates & "Export").Select(Function(s) Path.GetFileName(s)).OrderBy(Function(s) s))
         Assert.Contains("<h1>Ponor 13: Jezero Milada</h1>", File.ReadAllText(m_sTemplates & "Export/" & asPages(1)))
+        Assert.Contains("<td>Poznámky</td><td></td>", File.ReadAllText(m_sTemplates & "Export/" & asPages(1)))
         Assert.Contains("<h1>Ponory: Jan Novák</h1>", File.ReadAllText(m_sTemplates & "Export/main.htm"))
         Assert.Equal(File.ReadAllText(m_sTemplates & "index.htm"), File.ReadAllText(m_sTemplates & "Export/index.htm"))
 
