@@ -34,10 +34,7 @@ Public Class LogbookTests
 
     <Fact>
     Public Sub LoadingDivesListsTheDiversDivesAndShowsTheLastOneThenTheChosenOne()
-        RecordInstall(m_sFolder)
-        Dim oMain As FMain = Open()
-
-        oMain.btnLoad.PerformClick()
+        Dim oMain As FMain = OpenWithDives(m_sFolder)
 
         Assert.Equal({"Ponor 12", "Ponor 13", "Ponor 14"}, Items(oMain.lstDives))
         Assert.Equal("Vyber ponor (celkem 3):", oMain.lblSelectDive.Text)
