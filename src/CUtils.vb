@@ -231,6 +231,7 @@ Public Class CUtils
             rowMyDiveRow = MakeMyBRAVANIADiveRow(rdrData, vtTotalDiveTime, rdtDiveGear)
             ' v této metodě se data z tabulky DIVE a DIVE_GEAR naplní v požadované podobě do datasetu
             tblDIVE.LoadDataRow(rowMyDiveRow.ItemArray, True)
+            tblDIVE_GEAR.Merge(rowMyDiveRow.Table.DataSet.Tables("DIVE_GEAR"))
 
             ' vytvoření formuláře pro tisk 
             Dim frm As New FRepGen()

@@ -29,7 +29,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub PrintingTheSelectedDiveShowsTheChosenReportWithItsDiveRowAndTrackPoints()
+    Public Sub PrintingTheSelectedDiveShowsTheChosenReportWithItsDiveRowGearAndTrackPoints()
         ChooseReports()
         Assert.Equal({"Ponor.rdlc"}, Items(m_oMain.cboReport))
 
@@ -42,6 +42,9 @@ Public Class PrintTests
                                       "; GEAR_SIMPLE=Maska, Ploutve, Nůž; "}
             Assert.Contains(sField, sShown)
         Next
+        Assert.Contains("dsBRAVANIA_DIVE_GEAR:" & vbLf & "NAME=Maska; MANUFACTURER=Cressi; IDGEAR=0" & vbLf &
+                        "NAME=Ploutve; MANUFACTURER=Mares; IDGEAR=1" & vbLf & "NAME=Nůž; MANUFACTURER=; IDGEAR=2" & vbLf & vbLf,
+                        sShown.Replace(vbCrLf, vbLf))
         Dim asTrackPoints As String() = sShown.Substring(sShown.IndexOf("BRAVANIADataSet_TrackPoints:")).Trim().Split({vbCrLf, vbLf}, StringSplitOptions.None)
         Assert.Equal(116, asTrackPoints.Length)
         Assert.All(asTrackPoints.Skip(1), Sub(s) Assert.Contains("; LogID=5; ", s))
