@@ -3,7 +3,8 @@
 ' http_proxy, so each request names the portal's absolute address. The home page hands out a session
 ' cookie; the form address (CUtils.DEFAULT_REP2SP_FILENAME), asked with a cookie given out here,
 ' records the dive's parameters, decoded, as one line of the record file and answers OK; asked
-' without one, it refuses (403). Anything else is not found (404).
+' without one, it refuses (403). Anything else is not found (404). Each connection is closed after one
+' answer, which Mono's client, reaching it as a proxy, reads from Proxy-Connection.
 ' Usage: mono Portal.exe PORT RECORD-FILE
 Imports System.IO
 Imports System.Net
@@ -58,7 +59,8 @@ Module Portal
 
         Dim abBody As Byte() = Encoding.UTF8.GetBytes("<html><body>" & sStatus & "</body></html>")
         Dim abHead As Byte() = Encoding.ASCII.GetBytes("HTTP/1.1 " & sStatus & vbCrLf & sCookie &
-            "Content-Type: text/html; charset=utf-8" & vbCrLf & "Content-Length: " & abBody.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
+            "Content-Type: text/html; charset=utf-8" & vbCrLf & "Content-Length: " & abBody.Length & vbCrLf & "Connection: close" & vbCrLf &
+            "Proxy-Connection: close" & vbCrLf & vbCrLf)
         voStream.Write(abHead, 0, abHead.Length)
         voStream.Write(abBody, 0, abBody.Length)
     End Sub
