@@ -483,7 +483,8 @@ Public Class CUtils
             End If
 
             ' komponování parametrů 
-            Dim s_params As String = "nazev=" + HttpUtility.UrlEncode(CStr(rdrDiveData(COL_LOKALITA)))
+            Dim s_params As String = "nazev=" + HttpUtility.UrlEncode( _
+                                        CStr(IIf(rdrDiveData(COL_LOKALITA) Is DBNull.Value, "", rdrDiveData(COL_LOKALITA))))
             s_params = s_params + "&dat=" + Format(rdrDiveData(COL_STARTTIME), "dd.MM.yyyy").ToString()
             s_params = s_params + "&cas=" + CDate(rdrDiveData(COL_STARTTIME)).TimeOfDay.ToString()
             ' The depth is converted with the current culture, so the decimal separator follows
@@ -670,7 +671,7 @@ Public Class CUtils
         ' jméno: XXX_LOKALITA_DDMMYYYY_HH_MI.htm kde XXX = jméno template
         ' zároveň se tady RĚší encoding
         Dim sFilename As String = ParseFileName(vsTemplateFileName)
-        Dim sLokalita As String = IIf(rdtDiveData(COL_LOKALITA) = "", "_", "_" & rdtDiveData(COL_LOKALITA) & "_")
+        Dim sLokalita As String = IIf(rdtDiveData(COL_LOKALITA).ToString() = "", "_", "_" & rdtDiveData(COL_LOKALITA) & "_")
         Return EndodeString2ASCII(sFilename + sLokalita + Format(rdtDiveData(COL_STARTTIME), "ddMMyyyy").ToString() _
                                   & "" & "_" & CDate(rdtDiveData(COL_STARTTIME)).TimeOfDay().Hours & "" _
                                   & CDate(rdtDiveData(COL_STARTTIME)).TimeOfDay().Minutes & ".htm")

@@ -72,7 +72,7 @@ Public Class FMain
 
         txtDiveStart.Text = ActualDive("StartTime")
         txtDiveEnd.Text = ActualDive("EndTime")
-        txtLokalita.Text = ActualDive("t_custom3")
+        txtLokalita.Text = ActualDive("t_custom3").ToString()
     End Sub
 
     Private Sub FMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -113,6 +113,20 @@ Public Class ExportTests
     End Sub
 
     <Fact>
+    Public Sub ADiveWithNoLocalityIsListedAndExportedWithoutOne()
+        Execute(m_sFolder, "UPDATE Items SET t_custom3 = NULL WHERE ItemID = 5")
+        ChooseTemplates()
+        m_oMain.cboHTMLTemplate.SelectedItem = "ponor.htm"
+        Dim oModals As New Modals()
+        oModals.Run(Sub() m_oMain.btnLoad.PerformClick())
+        Assert.Empty(oModals.Seen)
+        Assert.Equal("", m_oMain.txtLokalita.Text)
+
+        Assert.Equal({"Info: Sestava je uložena v souboru ponor_10082024_1115.htm"}, Export())
+        Assert.Contains("<h1>Ponor 14: </h1>", File.ReadAllText(m_sTemplates & "Export/ponor_10082024_1115.htm"))
+    End Sub
+
+    <Fact>
     Public Sub WithNoTemplateChosenOrOneThatCantBeReadTheProgramSaysSoAndWritesNothing()
         Assert.Equal({"Chyba!: Není vybrána žádná HTML předloha!"}, Export())
 

@@ -45,6 +45,19 @@ Public Class PortalTests
     End Sub
 
     <Fact>
+    Public Sub ADiveWithNoLocalityIsPostedWithAnEmptyName()
+        Execute(m_sFolder, "UPDATE Items SET t_custom3 = NULL WHERE ItemID = 5")
+        Dim oModals As New Modals()
+        oModals.Run(Sub() m_oMain.btnLoad.PerformClick())
+        StartPortal()
+
+        Assert.Empty(ClickMenu("&Hlášení na SP"))
+
+        Assert.Equal({String.Join(vbTab, "nazev=", "dat=10.08.2024", "cas=11:15:00", "mxh=" & CStr(24.8D), "tpx=22", "tpn=6", "pzn=Hluboký ponor ke skalní stěně.")},
+                     File.ReadAllLines(m_sFolder & "portal.txt"))
+    End Sub
+
+    <Fact>
     Public Sub WithThePortalUnreachableTheProgramShowsItsErrorMessageAndGoesOn()
         Dim asSeen As List(Of String) = ClickMenu("&Hlášení na SP")
 

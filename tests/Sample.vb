@@ -12,13 +12,17 @@ Friend Module Sample
     Public Function MakeDatabase() As String
         Dim sFolder As String = Path.Combine(Path.GetTempPath(), "solsavex-" & Guid.NewGuid().ToString("N")) & "/"
         Directory.CreateDirectory(sFolder)
-        Dim sScript As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "D9.sql")
-        Using oProcess As Process = Process.Start(New ProcessStartInfo("sqlite3", """" & sFolder & "D9.mdb"" "".read " & sScript & """") With {.UseShellExecute = False})
+        Execute(sFolder, ".read " & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "D9.sql"))
+        Return sFolder
+    End Function
+
+    ''' <summary>Runs SQL (or an sqlite3 command) on the folder's D9.mdb.</summary>
+    Public Sub Execute(ByVal vsFolder As String, ByVal vsSql As String)
+        Using oProcess As Process = Process.Start(New ProcessStartInfo("sqlite3", """" & vsFolder & "D9.mdb"" """ & vsSql & """") With {.UseShellExecute = False})
             oProcess.WaitForExit()
             Assert.Equal(0, oProcess.ExitCode)
         End Using
-        Return sFolder
-    End Function
+    End Sub
 
     ''' <summary>Copies a folder shipped beside the program (Templates, Reports) into the folder; returns the copy, ending in "/".</summary>
     Public Function CopyShipped(ByVal vsFolder As String, ByVal vsName As String) As String
