@@ -519,7 +519,10 @@ Public Class FMain
 
         ' The image shares the page's name from GetFileName, with ".gif" appended.
         Dim strFile As String = GetFileName(cboHTMLTemplate.SelectedItem.ToString, voDive) & ".gif"
+        ' Printing comes here without the export's preparation, so the slash and the folder are made here too.
+        If Not txtHTMLTemplates.Text.EndsWith("\") Then txtHTMLTemplates.Text &= "\"
         Dim exportPath As String = txtHTMLTemplates.Text & "Export\"
+        Directory.CreateDirectory(exportPath)
         Dim strImg As String = exportPath & strFile
 
         oChart.Draw(strImg)

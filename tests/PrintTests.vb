@@ -4,18 +4,19 @@ Public Class PrintTests
 
     Private ReadOnly m_sFolder As String = MakeDatabase()
     Private ReadOnly m_sReports As String = CopyShipped(m_sFolder, "Reports")
+    Private ReadOnly m_sTemplates As String = CopyShipped(m_sFolder, "Templates")
     Private ReadOnly m_oMain As FMain
 
     Public Sub New()
         ClearRegistry()
-        StoreSetting("HTML_Templates_Path", CopyShipped(m_sFolder, "Templates"))
+        StoreSetting("HTML_Templates_Path", m_sTemplates)
         m_oMain = OpenWithDives(m_sFolder)
     End Sub
 
     ''' <summary>Runs the action and returns what each report window that opened showed.</summary>
     Private Function Reports(ByVal vAction As Action) As List(Of String)
         Dim asShown As New List(Of String)
-        Dim oModals As New Modals(Sub(voForm) asShown.Add(CType(voForm, FRepGen).ReportViewer1.Controls(0).Text))
+        Dim oModals As New Modals(Sub(voForm) If TypeOf voForm Is FRepGen Then asShown.Add(CType(voForm, FRepGen).ReportViewer1.Controls(0).Text))
         oModals.Run(vAction)
         Assert.Equal(Enumerable.Repeat("Sestava", asShown.Count), oModals.Seen)
         Return asShown
@@ -49,6 +50,17 @@ Public Class PrintTests
         Assert.Equal(116, asTrackPoints.Length)
         Assert.All(asTrackPoints.Skip(1), Sub(s) Assert.Contains("; LogID=5; ", s))
         Assert.Equal("Tisk", m_oMain.btnPrint.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PrintingBeforeAnyExportMakesTheExportFolderForTheProfileChart()
+        ChooseReports()
+        m_oMain.cboHTMLTemplate.SelectedItem = "ponor.htm"
+        Directory.Delete(m_sTemplates & "Export")
+
+        Assert.Contains("; NAME=Ponor 14; ", Reports(Sub() m_oMain.btnPrint.PerformClick()).Single())
+
+        Assert.True(File.Exists(m_sTemplates & "Export/ponor_Lom Jesenny_10082024_1115.htm.gif"))
     End Sub
 
     <Fact>
