@@ -173,11 +173,11 @@ Public Class LineChartAbs
             Dim dp As datapoint = o
             'joined points
             If pdp.valid Then
-                ' Points are placed by ScaleX, not by the minute divisions. They match the ticks
-                ' only when ScaleX equals 60 * Xdivs seconds.
-                Dim prevx As Single = areaWidth * (pdp.x - Xorigin) / ScaleX
+                ' Points are placed by the minute divisions of the time axis, Xdivs minutes of 60
+                ' seconds, so each one sits at its labelled minute tick.
+                Dim prevx As Single = areaWidth * (pdp.x - Xorigin) / (60 * Xdivs)
                 Dim prevy As Single = areaHeight * (pdp.y - Yorigin) / ScaleY
-                Dim currx As Single = areaWidth * (dp.x - Xorigin) / ScaleX
+                Dim currx As Single = areaWidth * (dp.x - Xorigin) / (60 * Xdivs)
                 Dim curry As Single = areaHeight * (dp.y - Yorigin) / ScaleY
                 g.DrawLine(AxisPen2, prevx, prevy, currx, curry)
             End If

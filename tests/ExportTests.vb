@@ -50,17 +50,21 @@ Public Class ExportTests
         Next
 
         ' The depth curve is the only blue inside the plot (800 x 600, 50 px margins); its deepest
-        ' point, 24.8 m on a scale to 26 m, lies 500 * 24.8 / 26 px below the top of the plot.
+        ' point, 24.8 m on a scale to 26 m, lies 500 * 24.8 / 26 px below the top of the plot. The
+        ' time axis has a tick a minute over 39 minutes, and the curve ends (at 2.5 m and 0 m) where
+        ' the 37th and 38th minutes are, 700 * 37 / 39 and 700 * 38 / 39 px right of the plot's edge.
         Using oChart As New Bitmap(m_sTemplates & "Export/ponor_Lom Jesenny_10082024_1115.htm.gif")
             Assert.Equal(New Size(800, 600), oChart.Size)
             Dim iDeepest As Integer = -1
+            Dim iLast As Integer = -1
             For y As Integer = 55 To 545
                 For x As Integer = 55 To 745
                     Dim oColor As Color = oChart.GetPixel(x, y)
-                    If oColor.B > 200 AndAlso oColor.R < 80 AndAlso oColor.G < 80 Then iDeepest = y
+                    If oColor.B > 200 AndAlso oColor.R < 80 AndAlso oColor.G < 80 Then iDeepest = y : iLast = Math.Max(iLast, x)
                 Next
             Next
             Assert.InRange(iDeepest, 50 + 477 - 3, 50 + 477 + 3)
+            Assert.InRange(iLast, 50 + 664, 50 + 682)
         End Using
     End Sub
 
