@@ -464,6 +464,7 @@ Public Class CUtils
     Public Shared Function ReportDive2SP(ByRef rdrDiveData As DataRow _
                                         , ByRef rsErrDesc As String _
                                         ) As Int32
+        Dim response As HttpWebResponse = Nothing
         Try
 
             ' adresy je možné exportovat následujícím způsobem
@@ -471,7 +472,6 @@ Public Class CUtils
 
             Dim href As String = DEFAULT_REP2SP_URL
             Dim request As HttpWebRequest
-            Dim response As HttpWebResponse
 
             ' první je spustit default stránku na serveru a získat si identifikátor 
             request = WebRequest.Create(href)
@@ -504,7 +504,6 @@ Public Class CUtils
             response.Close()
             response = request.GetResponse()
             rc = response.StatusCode
-            response.Close()
             If rc <> HttpStatusCode.OK Then
                 rsErrDesc = response.StatusDescription
                 Return L_RET_ERR
@@ -514,6 +513,9 @@ Public Class CUtils
         Catch ex As Exception
             rsErrDesc = ex.Message
             Return L_RET_ERR
+        Finally
+            ' The response is closed on every return, so no connection stays held.
+            If response IsNot Nothing Then response.Close()
         End Try
     End Function
 

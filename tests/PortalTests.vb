@@ -45,12 +45,18 @@ Public Class PortalTests
     End Sub
 
     <Fact>
-    Public Sub ADiveWithNoLocalityIsPostedWithAnEmptyName()
-        Execute(m_sFolder, "UPDATE Items SET t_custom3 = NULL WHERE ItemID = 5")
+    Public Sub PostsThatFailHoldNoConnectionAndADiveWithNoLocalityIsPostedWithAnEmptyName()
+        Execute(m_sFolder, "UPDATE Items SET t_custom3 = NULL WHERE ItemID = 5; UPDATE Items SET d_custom9 = NULL WHERE ItemID = 4")
         Dim oModals As New Modals()
         oModals.Run(Sub() m_oMain.btnLoad.PerformClick())
         StartPortal()
 
+        ' A dive with no depth can't be posted; Mono allows two connections to a server.
+        m_oMain.lstDives.SelectedIndex = 1
+        For i As Integer = 1 To 2
+            Assert.StartsWith("Chyba!: ", ClickMenu("&Hlášení na SP").Single())
+        Next
+        m_oMain.lstDives.SelectedIndex = 2
         Assert.Empty(ClickMenu("&Hlášení na SP"))
 
         Assert.Equal({String.Join(vbTab, "nazev=", "dat=10.08.2024", "cas=11:15:00", "mxh=" & CStr(24.8D), "tpx=22", "tpn=6", "pzn=Hluboký ponor ke skalní stěně.")},
