@@ -675,8 +675,8 @@ Public Class CUtils
         Dim sFilename As String = ParseFileName(vsTemplateFileName)
         Dim sLokalita As String = IIf(rdtDiveData(COL_LOKALITA).ToString() = "", "_", "_" & rdtDiveData(COL_LOKALITA) & "_")
         Return EndodeString2ASCII(sFilename + sLokalita + Format(rdtDiveData(COL_STARTTIME), "ddMMyyyy").ToString() _
-                                  & "" & "_" & CDate(rdtDiveData(COL_STARTTIME)).TimeOfDay().Hours & "" _
-                                  & CDate(rdtDiveData(COL_STARTTIME)).TimeOfDay().Minutes & ".htm")
+                                  & "" & "_" & CDate(rdtDiveData(COL_STARTTIME)).TimeOfDay().Hours.ToString("00") & "_" _
+                                  & CDate(rdtDiveData(COL_STARTTIME)).TimeOfDay().Minutes.ToString("00") & ".htm")
     End Function
 
     ' funkce pro parsování jména souboru 

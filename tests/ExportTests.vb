@@ -33,9 +33,9 @@ Public Class ExportTests
         Assert.Equal({"index.htm", "main.htm", "menu.htm", "ponor.htm"}, Items(m_oMain.cboHTMLTemplate).OrderBy(Function(s) s))
         m_oMain.cboHTMLTemplate.SelectedItem = "ponor.htm"
 
-        Assert.Equal({"Info: Sestava je uložena v souboru ponor_Lom Jesenny_10082024_1115.htm"}, Export())
+        Assert.Equal({"Info: Sestava je uložena v souboru ponor_Lom Jesenny_10082024_11_15.htm"}, Export())
 
-        Dim sPage As String = File.ReadAllText(m_sTemplates & "Export/ponor_Lom Jesenny_10082024_1115.htm")
+        Dim sPage As String = File.ReadAllText(m_sTemplates & "Export/ponor_Lom Jesenny_10082024_11_15.htm")
         Assert.DoesNotContain("<%", sPage)
         For Each sRow As String In {"<h1>Ponor 14: Lom Jesenný</h1>", "<td>Číslo ponoru</td><td>14</td>", "<td>Datum</td><td>10.8.2024</td>",
                                     "<td>Začátek</td><td>11:15:00</td>", "<td>Konec</td><td>11:53:00</td>", "<td>Doba ponoru</td><td>00:38:00 (2280 s)</td>",
@@ -45,7 +45,7 @@ Public Class ExportTests
                                     "<td>Partner</td><td>Eva Malá</td>", "<td>Výstroj</td><td>Maska, Ploutve, Nůž</td>", "<td>Zátěž (kg)</td><td>7</td>",
                                     "<td>Max. pO2</td><td>" & CStr(1.6D) & "</td>", "<td>Láhev (l)</td><td>12</td>", "<td>200 / 50 / 232</td>",
                                     "<td>Interval záznamu (s)</td><td>20</td>", "<td>Poznámky</td><td>Hluboký ponor ke skalní stěně.</td>",
-                                    "<img SRC=""ponor_Lom Jesenny_10082024_1115.htm.gif"" alt=""Profil ponoru"">"}
+                                    "<img SRC=""ponor_Lom Jesenny_10082024_11_15.htm.gif"" alt=""Profil ponoru"">"}
             Assert.Contains(sRow, sPage)
         Next
 
@@ -53,7 +53,7 @@ Public Class ExportTests
         ' point, 24.8 m on a scale to 26 m, lies 500 * 24.8 / 26 px below the top of the plot. The
         ' time axis has a tick a minute over 39 minutes, and the curve ends (at 2.5 m and 0 m) where
         ' the 37th and 38th minutes are, 700 * 37 / 39 and 700 * 38 / 39 px right of the plot's edge.
-        Using oChart As New Bitmap(m_sTemplates & "Export/ponor_Lom Jesenny_10082024_1115.htm.gif")
+        Using oChart As New Bitmap(m_sTemplates & "Export/ponor_Lom Jesenny_10082024_11_15.htm.gif")
             Assert.Equal(New Size(800, 600), oChart.Size)
             Dim iDeepest As Integer = -1
             Dim iLast As Integer = -1
@@ -79,7 +79,7 @@ Public Class ExportTests
 
         Assert.Equal({"Info: Sestavy jsou uloženy v adresáři " & m_sChosen & "Export\"}, Export())
 
-        Dim asPages As String() = {"ponor_Lom Borek_18052024_930.htm", "ponor_Jezero Milada_22062024_145.htm", "ponor_Lom Jesenny_10082024_1115.htm"}
+        Dim asPages As String() = {"ponor_Lom Borek_18052024_09_30.htm", "ponor_Jezero Milada_22062024_14_05.htm", "ponor_Lom Jesenny_10082024_11_15.htm"}
         Assert.Equal(asPages.Concat(asPages.Select(Function(s) s & ".gif")).Concat({"index.htm", "main.htm", "menu.htm"}).OrderBy(Function(s) s),
                      Directory.GetFiles(m_sTemplates & "Export").Select(Function(s) Path.GetFileName(s)).OrderBy(Function(s) s))
         Assert.Contains("<h1>Ponor 13: Jezero Milada</h1>", File.ReadAllText(m_sTemplates & "Export/" & asPages(1)))
@@ -106,9 +106,9 @@ Public Class ExportTests
 
         For iExport As Integer = 1 To 2
             Export()
-            For Each oPage In {New With {.File = "ponor_Lom Borek_18052024_930.htm", .Number = 112, .Total = "00:43:00"},
-                               New With {.File = "ponor_Jezero Milada_22062024_145.htm", .Number = 113, .Total = "01:28:00"},
-                               New With {.File = "ponor_Lom Jesenny_10082024_1115.htm", .Number = 114, .Total = "02:06:00"}}
+            For Each oPage In {New With {.File = "ponor_Lom Borek_18052024_09_30.htm", .Number = 112, .Total = "00:43:00"},
+                               New With {.File = "ponor_Jezero Milada_22062024_14_05.htm", .Number = 113, .Total = "01:28:00"},
+                               New With {.File = "ponor_Lom Jesenny_10082024_11_15.htm", .Number = 114, .Total = "02:06:00"}}
                 Dim sPage As String = File.ReadAllText(m_sTemplates & "Export/" & oPage.File)
                 Assert.Contains("<td>Číslo ponoru</td><td>" & oPage.Number & "</td>", sPage)
                 Assert.Contains("<td>Celkový čas ponorů</td><td>" & oPage.Total & "</td>", sPage)
@@ -126,8 +126,8 @@ Public Class ExportTests
         Assert.Empty(oModals.Seen)
         Assert.Equal("", m_oMain.txtLokalita.Text)
 
-        Assert.Equal({"Info: Sestava je uložena v souboru ponor_10082024_1115.htm"}, Export())
-        Assert.Contains("<h1>Ponor 14: </h1>", File.ReadAllText(m_sTemplates & "Export/ponor_10082024_1115.htm"))
+        Assert.Equal({"Info: Sestava je uložena v souboru ponor_10082024_11_15.htm"}, Export())
+        Assert.Contains("<h1>Ponor 14: </h1>", File.ReadAllText(m_sTemplates & "Export/ponor_10082024_11_15.htm"))
     End Sub
 
     <Fact>

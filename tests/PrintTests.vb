@@ -60,7 +60,7 @@ Public Class PrintTests
 
         Assert.Contains("; NAME=Ponor 14; ", Reports(Sub() m_oMain.btnPrint.PerformClick()).Single())
 
-        Assert.True(File.Exists(m_sTemplates & "Export/ponor_Lom Jesenny_10082024_1115.htm.gif"))
+        Assert.True(File.Exists(m_sTemplates & "Export/ponor_Lom Jesenny_10082024_11_15.htm.gif"))
     End Sub
 
     <Fact>
