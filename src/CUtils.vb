@@ -247,6 +247,7 @@ Public Class CUtils
             frm.ReportViewer1.LocalReport.ReportPath = vsReportTemplateName
             ' zobrazení reportu
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             LogError("Chyba při tisku: " + Chr(13) + Chr(10) + ex.Message)
         End Try
@@ -616,13 +617,13 @@ Public Class CUtils
                 If arrSubKeys.GetValue(i_).ToString.StartsWith("Suunto") Then
                     keyUninst = key.OpenSubKey(arrSubKeys.GetValue(i_).ToString)
                     ' nalézt installační cestu
-                    sRetVal = keyUninst.GetValue(REG_KEY_BRAVANIA_INSTALL_LOCATION)
-                    ' InstallLocation is joined to the file name with no separator, so the
-                    ' location has to end with a backslash for the file to be found.
-                    If My.Computer.FileSystem.FileExists(sRetVal + DEFAULT_DB_NAME) Then
-                        Return sRetVal + DEFAULT_DB_NAME
+                    sRetVal = keyUninst.GetValue(REG_KEY_BRAVANIA_INSTALL_LOCATION, "")
+                    ' InstallLocation may end with a backslash or not; Path.Combine puts one
+                    ' between it and the file name. Without the file the next entry is tried.
+                    If My.Computer.FileSystem.FileExists(Path.Combine(sRetVal, DEFAULT_DB_NAME)) Then
+                        Return Path.Combine(sRetVal, DEFAULT_DB_NAME)
                     Else
-                        Return ""
+                        Continue For
                     End If
                 End If
             Next
@@ -710,7 +711,11 @@ Public Class CUtils
         sText = sText.Replace("é", "e")
         sText = sText.Replace("É", "E")
         sText = sText.Replace("ů", "u")
+        sText = sText.Replace("Ů", "U")
+        sText = sText.Replace("ú", "u")
         sText = sText.Replace("Ú", "U")
+        sText = sText.Replace("ď", "d")
+        sText = sText.Replace("Ď", "D")
         sText = sText.Replace("ť", "t")
         sText = sText.Replace("Ť", "T")
         sText = sText.Replace("ň", "n")

@@ -186,6 +186,7 @@ Public Class FMain
 
             btnPrint.Text = "Tisk"
         Catch ex As Exception
+            btnPrint.Text = "Tisk"
             MessageBox.Show(ex.Message, "Chyba!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -480,6 +481,7 @@ Public Class FMain
 
         'nacteni profilu daneho ponoru a oddycemu
         rbReadDivProfile = GetDiveProfile(txtDBPath.Text, sSDMDBPwd, voDive("ItemID"), voDive("i_custom4"), rdtProfileData, rsErrDesc)
+        If rbReadDivProfile <> L_RET_OK Then Throw New Exception(rsErrDesc)
 
         'k cislu ponoru, jak je nacteno z databaze, se pricte zadany pocet ponoru
         voDive("i_custom11") = voDive("i_custom11", DataRowVersion.Original) + txtDiveNumAdd.Value
@@ -488,6 +490,7 @@ Public Class FMain
 
         'nacteni vybavy potapece
         rbReadDivProfile = GetItemsByType(txtDBPath.Text, sSDMDBPwd, ItemTypeEnum.ITEM_TYPE_OBJECT_GEAR, voDive("UserID"), rdtDiveGear, rsErrDesc)
+        If rbReadDivProfile <> L_RET_OK Then Throw New Exception(rsErrDesc)
 
         'vykresleni profilu ponoru
         Dim oChart As New LineChartAbs(800, 600)

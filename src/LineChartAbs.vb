@@ -190,7 +190,8 @@ Public Class LineChartAbs
         Using oStream As IO.Stream = IO.File.Create(filename)
             b.Save(oStream, ImageFormat.Gif)
         End Using
-        ' The bitmap is released here, so this instance can be drawn only once.
+        ' The bitmap and its graphics are released here, so this instance can be drawn only once.
+        g.Dispose()
         b.Dispose()
 
     End Sub
