@@ -617,11 +617,11 @@ Public Class CUtils
                 If arrSubKeys.GetValue(i_).ToString.StartsWith("Suunto") Then
                     keyUninst = key.OpenSubKey(arrSubKeys.GetValue(i_).ToString)
                     ' nalézt installační cestu
-                    sRetVal = keyUninst.GetValue(REG_KEY_BRAVANIA_INSTALL_LOCATION, "")
                     ' InstallLocation may end with a backslash or not; Path.Combine puts one
                     ' between it and the file name. Without the file the next entry is tried.
-                    If My.Computer.FileSystem.FileExists(Path.Combine(sRetVal, DEFAULT_DB_NAME)) Then
-                        Return Path.Combine(sRetVal, DEFAULT_DB_NAME)
+                    sRetVal = Path.Combine(keyUninst.GetValue(REG_KEY_BRAVANIA_INSTALL_LOCATION, ""), DEFAULT_DB_NAME)
+                    If My.Computer.FileSystem.FileExists(sRetVal) Then
+                        Return sRetVal
                     Else
                         Continue For
                     End If
@@ -676,8 +676,7 @@ Public Class CUtils
         Dim sFilename As String = ParseFileName(vsTemplateFileName)
         Dim sLokalita As String = IIf(rdtDiveData(COL_LOKALITA).ToString() = "", "_", "_" & rdtDiveData(COL_LOKALITA) & "_")
         Return EndodeString2ASCII(sFilename + sLokalita + Format(rdtDiveData(COL_STARTTIME), "ddMMyyyy").ToString() _
-                                  & "" & "_" & CDate(rdtDiveData(COL_STARTTIME)).TimeOfDay().Hours.ToString("00") & "_" _
-                                  & CDate(rdtDiveData(COL_STARTTIME)).TimeOfDay().Minutes.ToString("00") & ".htm")
+                                  & "_" & Format(rdtDiveData(COL_STARTTIME), "HH_mm") & ".htm")
     End Function
 
     ' funkce pro parsování jména souboru 
