@@ -30,14 +30,14 @@ Public Class FMain
             'nacteni ponoru
             riResult = GetItemsByType(txtDBPath.Text, sSDMDBPwd, ItemTypeEnum.ITEM_TYPE_OBJECT_DIVESTART, cboUsers.SelectedValue, m_dtDiveStarts, rsErrDesc)
 
-            If Not riResult = 0 Then
+            If Not riResult = L_RET_OK Then
                 LogError("Došlo k chybě při načítání ponorů!" & vbCrLf & rsErrDesc)
                 Exit Sub
             End If
             'plneni ponorů
             lstDives.DataSource = m_dtDiveStarts
-            lstDives.DisplayMember = "Name"
-            lstDives.ValueMember = "ItemID"
+            lstDives.DisplayMember = COL_NAME
+            lstDives.ValueMember = COL_ITEM_ID
 
             If m_dtDiveStarts Is Nothing Then
                 lblSelectDive.Text = "Vyber ponor:"
@@ -70,16 +70,16 @@ Public Class FMain
         ' With index -1, ActualDive would ask for Rows(-1).
         If lstDives.SelectedIndex = -1 Then Exit Sub
 
-        txtDiveStart.Text = ActualDive("StartTime")
-        txtDiveEnd.Text = ActualDive("EndTime")
-        txtLokalita.Text = ActualDive("t_custom3").ToString()
+        txtDiveStart.Text = ActualDive(COL_STARTTIME)
+        txtDiveEnd.Text = ActualDive(COL_ENDTIME)
+        txtLokalita.Text = ActualDive(COL_LOKALITA).ToString()
     End Sub
 
     Private Sub FMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim rsErrDesc As String = ""
         Dim rsSDMDBPath As String = ""
 
-        rsSDMDBPath = GetRegValue("BRAVANIA_DB_Path")
+        rsSDMDBPath = GetRegValue(REG_KEY_DB_PATH)
         If rsSDMDBPath = "" Then rsSDMDBPath = FindBRAVANIAInstallPath()
 
         'cesta k DB BRAVANIA
@@ -107,49 +107,49 @@ Public Class FMain
         End If
 
         'cesta k RPT sestavam
-        txtReportPath.Text = GetRegValue("Report_Path")
+        txtReportPath.Text = GetRegValue(REG_KEY_REPORT_PATH)
         ReadReports()
 
         'cesta k HTML sablonam
-        txtHTMLTemplates.Text = GetRegValue("HTML_Templates_Path")
+        txtHTMLTemplates.Text = GetRegValue(REG_KEY_HTML_TEMPLATES_PATH)
         ReadHTMLTemplates()
 
         ' Both restores share one Try, so a bad stored diver index also skips restoring the report
         ' index. A failure leaves whatever binding and ReadReports selected.
         Try
-            cboUsers.SelectedIndex = GetRegValue("SelDiver_Index")
-            cboReport.SelectedIndex = GetRegValue("SelReport_Index")
+            cboUsers.SelectedIndex = GetRegValue(REG_KEY_SELECTED_DIVER_IX)
+            cboReport.SelectedIndex = GetRegValue(REG_KEY_SELECTED_REPORT)
         Catch ex As Exception
 
         End Try
 
-        txtDiveNumAdd.Value = GetRegValue("DiveNum_Add")
-        txtTotalDiveTimeAdd.Value = GetRegValue("TotalDiveTime_Add")
+        txtDiveNumAdd.Value = GetRegValue(REG_KEY_DIVE_NUM_ADD)
+        txtTotalDiveTimeAdd.Value = GetRegValue(REG_KEY_TOTAL_DIVE_TIME_ADD)
 
-        chkLoadDivesAutomat.Checked = GetRegValue("LoadDives_Automatically")
+        chkLoadDivesAutomat.Checked = GetRegValue(REG_KEY_LOAD_DIVES_AUTOMAT)
 
         'ponory se budou nahravat automaticky
         If chkLoadDivesAutomat.Checked Then btnLoad_Click(sender, e)
 
-        chkOpenHTMLinIE.Checked = GetRegValue("OpenHTMLExportIE")
-        chkMultipleReport.Checked = GetRegValue("MultipleDiveSelection")
+        chkOpenHTMLinIE.Checked = GetRegValue(REG_KEY_OPEN_HTML_IE)
+        chkMultipleReport.Checked = GetRegValue(REG_KEY_MULTIPLE_DIVE_SELECTION)
     End Sub
 
     Private Sub FMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        SetRegValue("BRAVANIA_DB_Path", txtDBPath.Text)
-        SetRegValue("Report_Path", txtReportPath.Text)
-        SetRegValue("HTML_Templates_Path", txtHTMLTemplates.Text)
+        SetRegValue(REG_KEY_DB_PATH, txtDBPath.Text)
+        SetRegValue(REG_KEY_REPORT_PATH, txtReportPath.Text)
+        SetRegValue(REG_KEY_HTML_TEMPLATES_PATH, txtHTMLTemplates.Text)
 
-        SetRegValue("DiveNum_Add", txtDiveNumAdd.Value)
-        SetRegValue("TotalDiveTime_Add", txtTotalDiveTimeAdd.Value)
+        SetRegValue(REG_KEY_DIVE_NUM_ADD, txtDiveNumAdd.Value)
+        SetRegValue(REG_KEY_TOTAL_DIVE_TIME_ADD, txtTotalDiveTimeAdd.Value)
 
         ' Indexes are saved only when something is selected, so -1 is never stored.
-        If cboUsers.SelectedItem IsNot Nothing Then SetRegValue("SelDiver_Index", cboUsers.SelectedIndex)
-        If cboReport.SelectedItem IsNot Nothing Then SetRegValue("SelReport_Index", cboReport.SelectedIndex)
+        If cboUsers.SelectedItem IsNot Nothing Then SetRegValue(REG_KEY_SELECTED_DIVER_IX, cboUsers.SelectedIndex)
+        If cboReport.SelectedItem IsNot Nothing Then SetRegValue(REG_KEY_SELECTED_REPORT, cboReport.SelectedIndex)
 
-        SetRegValue("LoadDives_Automatically", chkLoadDivesAutomat.Checked)
-        SetRegValue("OpenHTMLExportIE", chkOpenHTMLinIE.Checked)
-        SetRegValue("MultipleDiveSelection", chkMultipleReport.Checked)
+        SetRegValue(REG_KEY_LOAD_DIVES_AUTOMAT, chkLoadDivesAutomat.Checked)
+        SetRegValue(REG_KEY_OPEN_HTML_IE, chkOpenHTMLinIE.Checked)
+        SetRegValue(REG_KEY_MULTIPLE_DIVE_SELECTION, chkMultipleReport.Checked)
     End Sub
 
     ''' <summary>
@@ -265,13 +265,13 @@ Public Class FMain
 
         'nacteni uzivatelu
         Dim dtTemp As DataTable = Nothing
-        riResult = GetItemsByType(txtDBPath.Text, sSDMDBPwd, 0, 0, dtTemp, rsErrDesc)
+        riResult = GetItemsByType(txtDBPath.Text, sSDMDBPwd, TYPE_USER, 0, dtTemp, rsErrDesc)
         ' Any nonzero result returns before binding, so cboUsers keeps its previous data.
-        If Not riResult = 0 Then Return False
+        If Not riResult = L_RET_OK Then Return False
 
         cboUsers.DataSource = dtTemp
-        cboUsers.DisplayMember = "Name"
-        cboUsers.ValueMember = "ItemID"
+        cboUsers.DisplayMember = COL_NAME
+        cboUsers.ValueMember = COL_ITEM_ID
 
         Return True
     End Function
@@ -280,7 +280,7 @@ Public Class FMain
         Get
             ' The designer default "(Default)" selects the built-in password. Any other text is
             ' passed as typed.
-            If txtDBpwd.Text = "(Default)" Then
+            If txtDBpwd.Text = DEFAULT_PWD Then
                 Return "BRAVANIA_DB_PASSWORD"
             Else
                 Return txtDBpwd.Text
@@ -356,8 +356,8 @@ Public Class FMain
             'pridat slash do cesty
             If Not txtHTMLTemplates.Text.EndsWith("\") Then txtHTMLTemplates.Text &= "\"
             'adresar pro vygenerovane sestavy
-            If Not Directory.Exists(txtHTMLTemplates.Text & "Export") Then Directory.CreateDirectory(txtHTMLTemplates.Text & "Export")
-            osExportPath = txtHTMLTemplates.Text & "Export\"      'adresar, kam ukladam vsechny vygenerovane HTML sestavy
+            If Not Directory.Exists(txtHTMLTemplates.Text & DEFAULT_EXPORT_DIR) Then Directory.CreateDirectory(txtHTMLTemplates.Text & DEFAULT_EXPORT_DIR)
+            osExportPath = txtHTMLTemplates.Text & DEFAULT_EXPORT_DIR & "\"      'adresar, kam ukladam vsechny vygenerovane HTML sestavy
 
             ' One selected dive, or single-select mode, takes the single-page branch.
             If lstDives.SelectedItems.Count > 1 Then
@@ -385,47 +385,47 @@ Public Class FMain
 
                     'pridat do pole
                     ooAllFileNames.Add(osActFileName)
-                    ooAllRepNames.Add(ooRow("Name"))
+                    ooAllRepNames.Add(ooRow(COL_NAME))
                 Next
 
                 ' The per-dive pages are already written by this point, so a missing main, menu or
                 ' index file leaves them in Export without a menu.
-                osMainHTML = LoadFile(txtHTMLTemplates.Text & "main.htm")
+                osMainHTML = LoadFile(txtHTMLTemplates.Text & DEFAULT_MAIN_FILE)
                 If osMainHTML = "" Then
-                    LogError("Soubor " & txtHTMLTemplates.Text & "main.htm se nepodařilo nahrát!")
+                    LogError("Soubor " & txtHTMLTemplates.Text & DEFAULT_MAIN_FILE & " se nepodařilo nahrát!")
                     Exit Sub
                 End If
 
-                osMenuHTML = LoadFile(txtHTMLTemplates.Text & "menu.htm")
+                osMenuHTML = LoadFile(txtHTMLTemplates.Text & DEFAULT_MENU_FILE)
                 If osMenuHTML = "" Then
-                    LogError("Soubor " & txtHTMLTemplates.Text & "menu.htm se nepodařilo nahrát!")
+                    LogError("Soubor " & txtHTMLTemplates.Text & DEFAULT_MENU_FILE & " se nepodařilo nahrát!")
                     Exit Sub
                 End If
 
-                If Not File.Exists(txtHTMLTemplates.Text & "index.htm") Then
-                    LogError("Soubor " & txtHTMLTemplates.Text & "index.htm se nepodařilo najít!")
+                If Not File.Exists(txtHTMLTemplates.Text & DEFAULT_INDEX_FILE) Then
+                    LogError("Soubor " & txtHTMLTemplates.Text & DEFAULT_INDEX_FILE & " se nepodařilo najít!")
                     Exit Sub
                 End If
 
                 'hodit jmeno uzivatele
-                osMainHTML = osMainHTML.Replace("<%USER_NAME%>", cboUsers.Text)
+                osMainHTML = osMainHTML.Replace(HTML_PAR_USER_NAME, cboUsers.Text)
 
                 'menu.htm
-                oiRepDetailStartInd = osMenuHTML.IndexOf("<%BEGIN_REPORTS%>")
-                oiRepDetailEndInd = osMenuHTML.IndexOf("<%END_REPORTS%>")
+                oiRepDetailStartInd = osMenuHTML.IndexOf(HTML_PAR_BEGIN_REPORTS)
+                oiRepDetailEndInd = osMenuHTML.IndexOf(HTML_PAR_END_REPORTS)
 
                 ' "<%BEGIN_REPORTS%>" is 17 characters and "<%END_REPORTS%>" is 15. With the begin
                 ' marker at 100 and the end marker at 200, the copy starts at 117 and is
                 ' 200-100-15-4 = 81 long, ending at 197. The two characters just before the end
                 ' marker are therefore left out, so templates must keep that layout.
-                osReportListTemplate = osMenuHTML.Substring(oiRepDetailStartInd + "<%BEGIN_REPORTS%>".Length, oiRepDetailEndInd - oiRepDetailStartInd - "<%END_REPORTS%>".Length - 4)
+                osReportListTemplate = osMenuHTML.Substring(oiRepDetailStartInd + HTML_PAR_BEGIN_REPORTS.Length, oiRepDetailEndInd - oiRepDetailStartInd - HTML_PAR_END_REPORTS.Length - 4)
                 osText = osMenuHTML.Substring(0, oiRepDetailStartInd)
 
                 ' ooAllFileNames and ooAllRepNames are filled in the same loop, so equal indexes
                 ' belong to the same dive.
                 For i = 0 To ooAllFileNames.Count - 1
-                    osTemp = osReportListTemplate.Replace("<%HTML_REPORT_PATH%>", ooAllFileNames(i))
-                    osTemp = osTemp.Replace("<%HTML_REPORT_NAME%>", ooAllRepNames(i))
+                    osTemp = osReportListTemplate.Replace(HTML_PAR_REPORT_PATH, ooAllFileNames(i))
+                    osTemp = osTemp.Replace(HTML_PAR_REPORT_NAME, ooAllRepNames(i))
                     osText &= osTemp
                     osTemp = ""
                 Next
@@ -433,16 +433,16 @@ Public Class FMain
                 ' The tail starts 3 characters after the end marker: with the end marker at 200 it
                 ' starts at 218. A missing marker gives IndexOf -1, Substring throws, and the
                 ' outer Catch logs it.
-                osText &= osMenuHTML.Substring(oiRepDetailEndInd + "<%END_REPORTS%>".Length + 3, osMenuHTML.Length - oiRepDetailEndInd - "<%END_REPORTS%>".Length - 3)
+                osText &= osMenuHTML.Substring(oiRepDetailEndInd + HTML_PAR_END_REPORTS.Length + 3, osMenuHTML.Length - oiRepDetailEndInd - HTML_PAR_END_REPORTS.Length - 3)
 
                 'zapiv do souboru "Index" a "Menu"
-                SaveFile(osExportPath & "main.htm", osMainHTML)
-                SaveFile(osExportPath & "menu.htm", osText)
+                SaveFile(osExportPath & DEFAULT_MAIN_FILE, osMainHTML)
+                SaveFile(osExportPath & DEFAULT_MENU_FILE, osText)
                 ' index.htm is copied unchanged, overwriting any earlier copy.
-                File.Copy(txtHTMLTemplates.Text & "index.htm", osExportPath & "index.htm", True)
+                File.Copy(txtHTMLTemplates.Text & DEFAULT_INDEX_FILE, osExportPath & DEFAULT_INDEX_FILE, True)
 
                 If chkOpenHTMLinIE.Checked Then
-                    Process.Start(osExportPath & "index.htm")
+                    Process.Start(osExportPath & DEFAULT_INDEX_FILE)
                 Else
                     MessageBox.Show("Sestavy jsou uloženy v adresáři " & osExportPath, "Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
@@ -480,21 +480,21 @@ Public Class FMain
         Dim rbReadDivProfile As Integer
 
         'nacteni profilu daneho ponoru a oddycemu
-        rbReadDivProfile = GetDiveProfile(txtDBPath.Text, sSDMDBPwd, voDive("ItemID"), voDive("i_custom4"), rdtProfileData, rsErrDesc)
+        rbReadDivProfile = GetDiveProfile(txtDBPath.Text, sSDMDBPwd, voDive(COL_ITEM_ID), voDive(COL_TIMER_INTERVAL), rdtProfileData, rsErrDesc)
         If rbReadDivProfile <> L_RET_OK Then Throw New Exception(rsErrDesc)
 
         'k cislu ponoru, jak je nacteno z databaze, se pricte zadany pocet ponoru
-        voDive("i_custom11") = voDive("i_custom11", DataRowVersion.Original) + txtDiveNumAdd.Value
+        voDive(COL_DIVE_NUM) = voDive(COL_DIVE_NUM, DataRowVersion.Original) + txtDiveNumAdd.Value
 
         rtTotalDiveTime = CalcTotalDiveTime(m_dtDiveStarts, txtTotalDiveTimeAdd.Value, m_dtDiveStarts.Rows.IndexOf(voDive) + 1)
 
         'nacteni vybavy potapece
-        rbReadDivProfile = GetItemsByType(txtDBPath.Text, sSDMDBPwd, ItemTypeEnum.ITEM_TYPE_OBJECT_GEAR, voDive("UserID"), rdtDiveGear, rsErrDesc)
+        rbReadDivProfile = GetItemsByType(txtDBPath.Text, sSDMDBPwd, ItemTypeEnum.ITEM_TYPE_OBJECT_GEAR, voDive(COL_USER_ID), rdtDiveGear, rsErrDesc)
         If rbReadDivProfile <> L_RET_OK Then Throw New Exception(rsErrDesc)
 
         'vykresleni profilu ponoru
         Dim oChart As New LineChartAbs(800, 600)
-        oChart.Title = voDive("t_custom3") & vbCrLf & voDive("StartTime")
+        oChart.Title = voDive(COL_LOKALITA) & vbCrLf & voDive(COL_STARTTIME)
         ' Both scales start at 0 and only grow to the largest point, so the axes always include
         ' the origin.
         oChart.Xorigin = 0
@@ -524,7 +524,7 @@ Public Class FMain
         Dim strFile As String = GetFileName(cboHTMLTemplate.SelectedItem.ToString, voDive) & ".gif"
         ' Printing comes here without the export's preparation, so the slash and the folder are made here too.
         If Not txtHTMLTemplates.Text.EndsWith("\") Then txtHTMLTemplates.Text &= "\"
-        Dim exportPath As String = txtHTMLTemplates.Text & "Export\"
+        Dim exportPath As String = txtHTMLTemplates.Text & DEFAULT_EXPORT_DIR & "\"
         Directory.CreateDirectory(exportPath)
         Dim strImg As String = exportPath & strFile
 
@@ -576,7 +576,7 @@ Public Class FMain
         Dim msg As String = ""
         ' Only the row at SelectedIndex is reported, even when several dives are selected.
         err = ReportDive2SP(ActualDive, msg)
-        If Not err = 0 Then LogError(msg)
+        If Not err = L_RET_OK Then LogError(msg)
     End Sub
 
     Private Sub SelectAllDives(ByVal sender As Object, ByVal e As EventArgs)
