@@ -224,8 +224,6 @@ Public Class CUtils
         Dim rowMyDiveRow As dsBRAVANIA.DIVERow = Nothing
         ' pak tabulku DIVE_GEAR
         Dim tblDIVE_GEAR As dsBRAVANIA.DIVE_GEARDataTable = ds.DIVE_GEAR
-        Dim rowMyGearRow As dsBRAVANIA.DIVE_GEARRow = Nothing
-        Dim rowGear As DataRow = Nothing
 
         Try
             rowMyDiveRow = MakeMyBRAVANIADiveRow(rdrData, vtTotalDiveTime, rdtDiveGear)
@@ -249,7 +247,7 @@ Public Class CUtils
             frm.ShowDialog()
             frm.Dispose()
         Catch ex As Exception
-            LogError("Chyba při tisku: " + Chr(13) + Chr(10) + ex.Message)
+            LogError("Chyba při tisku: " + vbCrLf + ex.Message)
         End Try
     End Sub
 
@@ -270,8 +268,6 @@ Public Class CUtils
         Dim rowMyDiveRow As dsBRAVANIA.DIVERow = Nothing
         ' pak tabulku DIVE_GEAR
         Dim tblDIVE_GEAR As dsBRAVANIA.DIVE_GEARDataTable = ds.DIVE_GEAR
-        Dim rowMyGearRow As dsBRAVANIA.DIVE_GEARRow = Nothing
-        Dim rowGear As DataRow = Nothing
 
         Try
             rowMyDiveRow = MakeMyBRAVANIADiveRow(rdrDiveData, vtTotalDiveTime, rdtDiveGear)
@@ -314,7 +310,7 @@ Public Class CUtils
             rsExportedHTML = rsExportedHTML.Replace(HTML_PAR_PROFIL_IMG, GetImgTag(vsProfilImgPath))
 
         Catch ex As Exception
-            LogError("Chyba při exportu: " + Chr(13) + Chr(10) + ex.Message)
+            LogError("Chyba při exportu: " + vbCrLf + ex.Message)
         End Try
     End Sub
 
@@ -348,7 +344,7 @@ Public Class CUtils
             ' For example, 23:50 to 00:30 on the next day gives 00:40:00.
             rowMyDiveRow.DIVETIME = rdrDiveData(COL_ENDTIME) - rdrDiveData(COL_STARTTIME)
             rowMyDiveRow.LOKALITA = IIf(rdrDiveData(COL_LOKALITA) Is DBNull.Value, "", rdrDiveData(COL_LOKALITA))
-            rowMyDiveRow.DIVE_DATE = Format(rdrDiveData(COL_STARTTIME), "d.M.yyyy").ToString
+            rowMyDiveRow.DIVE_DATE = Format(rdrDiveData(COL_STARTTIME), "d.M.yyyy")
             ' Decimal.Round rounds a midpoint to the even digit, so 12.25 becomes 12.2 and 12.35
             ' becomes 12.4.
             rowMyDiveRow.MAX_DEPTH = Decimal.Round(CDec(rdrDiveData(COL_MAX_DEPTH)), 1)
@@ -386,8 +382,7 @@ Public Class CUtils
                 For Each rowGear In rdtDiveGear.Rows
 
                     rowMyGearRow = tblDIVE_GEAR.NewDIVE_GEARRow
-                    ' The literal "Name" here is the same column as COL_GEAR_NAME.
-                    rowMyGearRow.NAME = rowGear.Item("Name")
+                    rowMyGearRow.NAME = rowGear.Item(COL_GEAR_NAME)
                     rowMyGearRow.MANUFACTURER = IIf(rowGear(COL_GEAR_MANUFACTURER) Is DBNull.Value, "", rowGear(COL_GEAR_MANUFACTURER))
                     ' přidej řádek podrobností do tabulky
                     tblDIVE_GEAR.AddDIVE_GEARRow(rowMyGearRow)
@@ -396,15 +391,15 @@ Public Class CUtils
                     ' "Mask, Fins". The separator appears only between names, and no gear leaves
                     ' it empty.
                     If rowMyDiveRow.GEAR_SIMPLE = "" Then
-                        rowMyDiveRow.GEAR_SIMPLE = rowGear.Item("Name")
+                        rowMyDiveRow.GEAR_SIMPLE = rowGear.Item(COL_GEAR_NAME)
                     Else
-                        rowMyDiveRow.GEAR_SIMPLE = rowMyDiveRow.GEAR_SIMPLE & ", " & rowGear.Item("Name")
+                        rowMyDiveRow.GEAR_SIMPLE = rowMyDiveRow.GEAR_SIMPLE & ", " & rowGear.Item(COL_GEAR_NAME)
                     End If
                 Next
             End If
             Return rowMyDiveRow
         Catch ex As Exception
-            LogError("Chyba při sestavování dat o ponoru: " + Chr(13) + Chr(10) + ex.Message)
+            LogError("Chyba při sestavování dat o ponoru: " + vbCrLf + ex.Message)
             Return Nothing
         End Try
     End Function
@@ -484,20 +479,20 @@ Public Class CUtils
             End If
 
             ' komponování parametrů 
-            Dim s_params As String = "nazev=" + HttpUtility.UrlEncode( _
+            Dim sParams As String = "nazev=" + HttpUtility.UrlEncode( _
                                         CStr(IIf(rdrDiveData(COL_LOKALITA) Is DBNull.Value, "", rdrDiveData(COL_LOKALITA))))
-            s_params = s_params + "&dat=" + Format(rdrDiveData(COL_STARTTIME), "dd.MM.yyyy").ToString()
-            s_params = s_params + "&cas=" + CDate(rdrDiveData(COL_STARTTIME)).TimeOfDay.ToString()
+            sParams = sParams + "&dat=" + Format(rdrDiveData(COL_STARTTIME), "dd.MM.yyyy")
+            sParams = sParams + "&cas=" + CDate(rdrDiveData(COL_STARTTIME)).TimeOfDay.ToString()
             ' The depth is converted with the current culture, so the decimal separator follows
             ' the Windows locale.
-            s_params = s_params + "&mxh=" + Decimal.Round(CDec(rdrDiveData(COL_MAX_DEPTH)), 1).ToString()
+            sParams = sParams + "&mxh=" + Decimal.Round(CDec(rdrDiveData(COL_MAX_DEPTH)), 1).ToString()
 
-            s_params = s_params + "&tpx=" + rdrDiveData(COL_TEMP_START_DIVE).ToString()
-            s_params = s_params + "&tpn=" + rdrDiveData(COL_TEMP_MAX_DEPTH).ToString()
-            s_params = s_params + "&pzn=" + HttpUtility.UrlEncode( _
+            sParams = sParams + "&tpx=" + rdrDiveData(COL_TEMP_START_DIVE).ToString()
+            sParams = sParams + "&tpn=" + rdrDiveData(COL_TEMP_MAX_DEPTH).ToString()
+            sParams = sParams + "&pzn=" + HttpUtility.UrlEncode( _
                                         CStr(IIf(rdrDiveData(COL_COMMENTS) Is DBNull.Value, "", rdrDiveData(COL_COMMENTS))))
 
-            href = DEFAULT_REP2SP_URL + DEFAULT_REP2SP_FILENAME + s_params
+            href = DEFAULT_REP2SP_URL + DEFAULT_REP2SP_FILENAME + sParams
             ' vlastní zaslání dat 
             request = WebRequest.Create(href)
             ' pro export je nutný identifikátor - AspSessionId
@@ -552,9 +547,8 @@ Public Class CUtils
     End Sub
 
     ''' <summary>
-    ''' Registry.SetValue creates the key itself if it is missing. Its path string has to stay equal
-    ''' to HKEY_CURRENT_USER plus PGM_REG_KEY. The stored kind follows the object type, so a String
-    ''' becomes REG_SZ and an Int32 becomes REG_DWORD.
+    ''' Registry.SetValue creates the key itself if it is missing. The stored kind follows the object
+    ''' type, so a String becomes REG_SZ and an Int32 becomes REG_DWORD.
     ''' </summary>
     Public Shared Sub SetRegValue(ByVal vsRegKeyName As String, ByVal voKeyVal As Object)
         Dim oKey As Microsoft.Win32.RegistryKey
@@ -566,7 +560,7 @@ Public Class CUtils
         If oKey Is Nothing Then
             oKey = My.Computer.Registry.CurrentUser.CreateSubKey(PGM_REG_KEY)
         End If
-        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\SolsaVex", vsRegKeyName, voKeyVal)
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\" & PGM_REG_KEY, vsRegKeyName, voKeyVal)
         oKey.Close()
     End Sub
 
@@ -595,7 +589,7 @@ Public Class CUtils
 
     ' funkce pro zjištění cesty do adresáře uložiště bravania
     Public Shared Function FindBRAVANIAInstallPath() As String
-        Dim i_ As Int32
+        Dim i As Int32
         Dim key As Microsoft.Win32.RegistryKey
         Dim keyUninst As Microsoft.Win32.RegistryKey
         Dim arrSubKeys() As String
@@ -613,9 +607,9 @@ Public Class CUtils
             arrSubKeys = key.GetSubKeyNames()
 
             ' zjistit postupně settingy
-            For i_ = 0 To arrSubKeys.Length - 1
-                If arrSubKeys.GetValue(i_).ToString.StartsWith("Suunto") Then
-                    keyUninst = key.OpenSubKey(arrSubKeys.GetValue(i_).ToString)
+            For i = 0 To arrSubKeys.Length - 1
+                If arrSubKeys(i).StartsWith("Suunto") Then
+                    keyUninst = key.OpenSubKey(arrSubKeys(i))
                     ' nalézt installační cestu
                     ' InstallLocation may end with a backslash or not; Path.Combine puts one
                     ' between it and the file name. Without the file the next entry is tried.
@@ -639,14 +633,14 @@ Public Class CUtils
         Try
             Dim fsHtmlTemplate As FileStream
             fsHtmlTemplate = File.OpenRead(vsFilePath)
-            Dim oTW As StreamReader
-            oTW = New StreamReader(fsHtmlTemplate, System.Text.Encoding.Default)
-            Dim s_HTML_Template As String
-            s_HTML_Template = oTW.ReadToEnd()
-            oTW.Close()
+            Dim oReader As StreamReader
+            oReader = New StreamReader(fsHtmlTemplate, System.Text.Encoding.Default)
+            Dim sHTMLTemplate As String
+            sHTMLTemplate = oReader.ReadToEnd()
+            oReader.Close()
             fsHtmlTemplate.Close()
             fsHtmlTemplate = Nothing
-            Return s_HTML_Template
+            Return sHTMLTemplate
         Catch ex As Exception
             Return ""
         End Try
@@ -657,9 +651,9 @@ Public Class CUtils
         Try
             Dim fsout As FileStream
             fsout = File.Create(vsFilePath)
-            Dim b_ As Byte()
-            b_ = System.Text.Encoding.Default.GetBytes(vsFile)
-            fsout.Write(b_, 0, b_.Length)
+            Dim arrBytes As Byte()
+            arrBytes = System.Text.Encoding.Default.GetBytes(vsFile)
+            fsout.Write(arrBytes, 0, arrBytes.Length)
             fsout.Flush()
             fsout.Close()
             Return True
@@ -675,7 +669,7 @@ Public Class CUtils
         ' zároveň se tady RĚší encoding
         Dim sFilename As String = ParseFileName(vsTemplateFileName)
         Dim sLokalita As String = IIf(rdtDiveData(COL_LOKALITA).ToString() = "", "_", "_" & rdtDiveData(COL_LOKALITA) & "_")
-        Return EndodeString2ASCII(sFilename + sLokalita + Format(rdtDiveData(COL_STARTTIME), "ddMMyyyy").ToString() _
+        Return EncodeString2ASCII(sFilename + sLokalita + Format(rdtDiveData(COL_STARTTIME), "ddMMyyyy") _
                                   & "_" & Format(rdtDiveData(COL_STARTTIME), "HH_mm") & ".htm")
     End Function
 
@@ -690,7 +684,7 @@ Public Class CUtils
     End Function
 
     ' funkce pro kodování do ASCII
-    Private Shared Function EndodeString2ASCII(ByVal vsText As String) As String
+    Private Shared Function EncodeString2ASCII(ByVal vsText As String) As String
         Dim sText As String = vsText.Replace("ě", "e")
         sText = sText.Replace("Ě", "E")
         sText = sText.Replace("š", "s")
@@ -730,7 +724,6 @@ Public Class CUtils
     ''' of the saved HTML file.
     ''' </summary>
     Private Shared Function GetImgTag(ByVal vsProfilImgPath As String) As String
-        Dim sRet As String = "<img SRC=""" + vsProfilImgPath + """ alt=""Profil ponoru"">"
-        Return sRet
+        Return "<img SRC=""" + vsProfilImgPath + """ alt=""Profil ponoru"">"
     End Function
 End Class
