@@ -105,8 +105,7 @@ Public Class LineChartAbs
             End If
             'draw the small tick mark
             If Not bDrawn Then g.DrawLine(LinePen, intX, yBase + 2, intX, yBase - 2)
-            ' Only the increment of valXdivs matters; the Math.Min result is discarded.
-            Math.Min(System.Threading.Interlocked.Increment(valXdivs), valXdivs - 1)
+            valXdivs += 1
         End While
         'steps on Y axis
         valXdivs = 0
@@ -156,8 +155,7 @@ Public Class LineChartAbs
             End If
             'draw the grid line
             If (valXdivs <> 0) And (valXdivs <> Ydivs) Then g.DrawLine(GridPen, border, yBase, border + areaWidth, yBase)
-            ' Only the increment of valXdivs matters; the Math.Min result is discarded.
-            Math.Min(System.Threading.Interlocked.Increment(valXdivs), valXdivs - 1)
+            valXdivs += 1
         End While
         ' Moves the origin to the plot corner, so depth 0 is drawn at the top, like the Y labels.
         g.TranslateTransform(border, border)
@@ -167,10 +165,8 @@ Public Class LineChartAbs
         Dim pdp As New datapoint
         ' The first point has no predecessor, so lines start at the second point.
         pdp.valid = False
-        Dim count As Integer = 0
         'draw data points
-        For Each o As datapoint In chartValues
-            Dim dp As datapoint = o
+        For Each dp As datapoint In chartValues
             'joined points
             If pdp.valid Then
                 ' Points are placed by the minute divisions of the time axis, Xdivs minutes of 60
@@ -183,7 +179,6 @@ Public Class LineChartAbs
             End If
 
             pdp = dp
-            count = count + 1
         Next
         'write the copyright message
         g.DrawString("© SolsaVex", New System.Drawing.Font("verdana", 7, FontStyle.Bold), MarkTxt, -30, areaHeight + 28)
