@@ -163,7 +163,6 @@ Public Class FMain
     End Property
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        Dim rsErrDesc As String = ""
         Dim dtDiveProfile As BRAVANIADataSet.TrackPointsDataTable = Nothing
         Dim dtDiveGear As DataTable = Nothing
         Dim rsProfilImgPath As String = ""
@@ -316,7 +315,6 @@ Public Class FMain
 
 #Region " PREPARE PRINT "
     Private Sub btnExport2HTML_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport2HTML.Click
-        Dim rsErrDesc As String = ""
         Dim dtDiveProfile As BRAVANIADataSet.TrackPointsDataTable = Nothing
         Dim dtDiveGear As DataTable = Nothing
         Dim rsProfilImgPath As String = ""
@@ -477,11 +475,11 @@ Public Class FMain
     Private Sub PrepareReport(ByVal voDive As DataRow, ByRef rdtProfileData As BRAVANIADataSet.TrackPointsDataTable, ByRef rdtDiveGear As DataTable, ByRef rtTotalDiveTime As TimeSpan, ByRef rsProfilImgPath As String)
         Dim rsErrDesc As String = ""
         Dim roTrackPoints As BRAVANIADataSet.TrackPointsRow
-        Dim rbReadDivProfile As Integer
+        Dim riResult As Integer
 
         'nacteni profilu daneho ponoru a oddycemu
-        rbReadDivProfile = GetDiveProfile(txtDBPath.Text, sSDMDBPwd, voDive(COL_ITEM_ID), voDive(COL_TIMER_INTERVAL), rdtProfileData, rsErrDesc)
-        If rbReadDivProfile <> L_RET_OK Then Throw New Exception(rsErrDesc)
+        riResult = GetDiveProfile(txtDBPath.Text, sSDMDBPwd, voDive(COL_ITEM_ID), voDive(COL_TIMER_INTERVAL), rdtProfileData, rsErrDesc)
+        If riResult <> L_RET_OK Then Throw New Exception(rsErrDesc)
 
         'k cislu ponoru, jak je nacteno z databaze, se pricte zadany pocet ponoru
         voDive(COL_DIVE_NUM) = voDive(COL_DIVE_NUM, DataRowVersion.Original) + txtDiveNumAdd.Value
@@ -489,8 +487,8 @@ Public Class FMain
         rtTotalDiveTime = CalcTotalDiveTime(m_dtDiveStarts, txtTotalDiveTimeAdd.Value, m_dtDiveStarts.Rows.IndexOf(voDive) + 1)
 
         'nacteni vybavy potapece
-        rbReadDivProfile = GetItemsByType(txtDBPath.Text, sSDMDBPwd, ItemTypeEnum.ITEM_TYPE_OBJECT_GEAR, voDive(COL_USER_ID), rdtDiveGear, rsErrDesc)
-        If rbReadDivProfile <> L_RET_OK Then Throw New Exception(rsErrDesc)
+        riResult = GetItemsByType(txtDBPath.Text, sSDMDBPwd, ItemTypeEnum.ITEM_TYPE_OBJECT_GEAR, voDive(COL_USER_ID), rdtDiveGear, rsErrDesc)
+        If riResult <> L_RET_OK Then Throw New Exception(rsErrDesc)
 
         'vykresleni profilu ponoru
         Dim oChart As New LineChartAbs(800, 600)
