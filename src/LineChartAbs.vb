@@ -77,24 +77,24 @@ Public Class LineChartAbs
         ' There is one division per minute of the largest time, plus one. For 600 s that gives 11
         ' divisions. CInt rounds halves to even.
         Xdivs = CInt(span.TotalMinutes + 1)
-        Dim valXdivs, skipXdivs As Integer
-        valXdivs = 0
-        skipXdivs = 5
+        Dim valDivs, skipDivs As Integer
+        valDivs = 0
+        skipDivs = 5
         'steps on X axis
-        While valXdivs <= Xdivs
+        While valDivs <= Xdivs
             Dim bDrawn As Boolean = False
-            Dim intX As Single = border + (valXdivs * areaWidth) / Xdivs
+            Dim intX As Single = border + (valDivs * areaWidth) / Xdivs
             Dim yBase As Single = Height - border
-            Dim dProc As Single = Xorigin + (ScaleX * valXdivs / Xdivs)
+            Dim dProc As Single = Xorigin + (ScaleX * valDivs / Xdivs)
             Dim dpbText As String = dProc.ToString()
-            If valXdivs = Xdivs Then
+            If valDivs = Xdivs Then
                 dpbText = "Čas(min)->" & vbCrLf & " "
                 g.DrawString(dpbText, MarkFont, AxisTxt, intX - 30, yBase + 23)
 
 
-            ElseIf valXdivs Mod skipXdivs = 0 Then
+            ElseIf valDivs Mod skipDivs = 0 Then
 
-                dpbText = valXdivs.ToString()
+                dpbText = valDivs.ToString()
                 'real value
 
                 g.DrawString(dpbText, MarkFont, MarkTxt, intX - 10, yBase + 10)
@@ -105,34 +105,34 @@ Public Class LineChartAbs
             End If
             'draw the small tick mark
             If Not bDrawn Then g.DrawLine(LinePen, intX, yBase + 2, intX, yBase - 2)
-            valXdivs += 1
+            valDivs += 1
         End While
         'steps on Y axis
-        valXdivs = 0
+        valDivs = 0
         Ydivs = ScaleY
         ' A fractional ScaleY between two ranges, such as 23.5, matches no case and keeps the skip
         ' of 5 left from the X axis.
         Select Case Ydivs
             Case Is < 15
-                skipXdivs = 1
+                skipDivs = 1
             Case 15 To 23
-                skipXdivs = 2
+                skipDivs = 2
             Case 24 To 32
-                skipXdivs = 3
+                skipDivs = 3
             Case 33 To 40
-                skipXdivs = 4
+                skipDivs = 4
             Case Is > 40
-                skipXdivs = 5
+                skipDivs = 5
         End Select
-        While valXdivs <= Ydivs
+        While valDivs <= Ydivs
             Dim intY As Single = border
-            ' This reduces to border + valXdivs * areaHeight / Ydivs, so 0 sits at the top and
+            ' This reduces to border + valDivs * areaHeight / Ydivs, so 0 sits at the top and
             ' depth grows downward. With areaHeight 300, border 50, ScaleY 30 and step 10, the
             ' line falls at y=150.
-            Dim yBase As Single = areaHeight - (areaHeight + border - valXdivs * areaHeight / Ydivs) + 2 * border
-            Dim dpbText As String = (Yorigin + (ScaleY * valXdivs / Ydivs)).ToString()
+            Dim yBase As Single = areaHeight - (areaHeight + border - valDivs * areaHeight / Ydivs) + 2 * border
+            Dim dpbText As String = (Yorigin + (ScaleY * valDivs / Ydivs)).ToString()
 
-            If valXdivs = Ydivs Then
+            If valDivs = Ydivs Then
                 Dim drawFormat As New StringFormat()
 
                 drawFormat.FormatFlags = System.Drawing.StringFormatFlags.DirectionVertical
@@ -141,7 +141,7 @@ Public Class LineChartAbs
                 g.DrawString(dpbText, MarkFont, AxisTxt, 5, yBase - 45 - areaHeight + border, drawFormat)
 
 
-            ElseIf valXdivs Mod skipXdivs = 0 Then
+            ElseIf valDivs Mod skipDivs = 0 Then
                 g.DrawString(dpbText, MarkFont, MarkTxt, 20, yBase - 6)
 
                 'draw the tick mark
@@ -154,8 +154,8 @@ Public Class LineChartAbs
                 g.DrawLine(LinePen, intY + 2, yBase, intY - 2, yBase)
             End If
             'draw the grid line
-            If (valXdivs <> 0) And (valXdivs <> Ydivs) Then g.DrawLine(GridPen, border, yBase, border + areaWidth, yBase)
-            valXdivs += 1
+            If (valDivs <> 0) And (valDivs <> Ydivs) Then g.DrawLine(GridPen, border, yBase, border + areaWidth, yBase)
+            valDivs += 1
         End While
         ' Moves the origin to the plot corner, so depth 0 is drawn at the top, like the Y labels.
         g.TranslateTransform(border, border)
