@@ -261,13 +261,7 @@ Public Class CUtils
                              , ByVal vsProfilImgPath As String _
                              )
 
-        ' sestav data do datasetu
-        Dim ds As dsBRAVANIA = New dsBRAVANIA
-        ' na začátek si naplň tabulku DIVE 
-        Dim tblDIVE As dsBRAVANIA.DIVEDataTable = ds.DIVE
         Dim rowMyDiveRow As dsBRAVANIA.DIVERow = Nothing
-        ' pak tabulku DIVE_GEAR
-        Dim tblDIVE_GEAR As dsBRAVANIA.DIVE_GEARDataTable = ds.DIVE_GEAR
 
         Try
             rowMyDiveRow = MakeMyBRAVANIADiveRow(rdrDiveData, vtTotalDiveTime, rdtDiveGear)
